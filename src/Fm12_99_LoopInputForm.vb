@@ -168,11 +168,11 @@ Public Class Fm12_99_LoopInputForm
                         ' needs an entry here, or singleTagData stays Nothing and the Select below
                         ' throws.
                         For Each tagElement As String() In tagInfoList
-                            If tagElement(common.TAGINFO_TAGNAME_INDEX_2) = xElement.Name Then
+                            If tagElement(TagInfo.KEY_TAG) = xElement.Name Then
                                 singleTagData = tagElement
                             End If
                         Next
-                        Select Case singleTagData(common.TAGINFO_INPUTTYPE_INDEX_3)
+                        Select Case singleTagData(TagInfo.KEY_TYPE)
                             Case "None", "Num"
                                 Dim textBox As New Windows.Forms.TextBox
                                 With textBox
@@ -185,8 +185,8 @@ Public Class Fm12_99_LoopInputForm
                                     .Multiline = Me.tb_順序番号.Multiline
                                     .Location = New System.Drawing.Point(Me.tb_順序番号.Location.X, Me.tb_順序番号.Location.Y + tPosi)
                                     ' The max length must be numeric text, or CType throws.
-                                    .MaxLength = CType(singleTagData(common.TAGINFO_MAXLENGTH_INDEX_4), Integer)
-                                    If singleTagData(common.TAGINFO_INPUTTYPE_INDEX_3) = "Num" Then
+                                    .MaxLength = CType(singleTagData(TagInfo.KEY_LIMIT), Integer)
+                                    If singleTagData(TagInfo.KEY_TYPE) = "Num" Then
                                         AddHandler .KeyPress, AddressOf common.InputOnlyNumber
                                     End If
                                 End With
@@ -199,10 +199,10 @@ Public Class Fm12_99_LoopInputForm
                                     .Size = Me.tb_順序番号.Size
                                     .Anchor = Me.tb_順序番号.Anchor
                                     .Location = New System.Drawing.Point(Me.tb_順序番号.Location.X, Me.tb_順序番号.Location.Y + tPosi)
-                                    .MaxLength = CType(singleTagData(common.TAGINFO_MAXLENGTH_INDEX_4), Integer)
-                                    If singleTagData(common.TAGINFO_INPUTTYPE_INDEX_3) = "Combo" Then
+                                    .MaxLength = CType(singleTagData(TagInfo.KEY_LIMIT), Integer)
+                                    If singleTagData(TagInfo.KEY_TYPE) = "Combo" Then
                                         .DropDownStyle = ComboBoxStyle.DropDownList
-                                    ElseIf singleTagData(common.TAGINFO_INPUTTYPE_INDEX_3) = "ComboInput" Then
+                                    ElseIf singleTagData(TagInfo.KEY_TYPE) = "ComboInput" Then
                                         .DropDownStyle = ComboBoxStyle.DropDown
                                     End If
                                     Dim data As String
