@@ -1,0 +1,111 @@
+Imports System.Reflection
+
+''' <summary>
+''' Test helpers: a temporary app-data folder holding a copy of the shipped data/, and a watcher
+''' that answers the message boxes and modal forms the program opens.
+''' </summary>
+Public Module Harness
+
+    ''' <summary>
+    ''' Points 治験計画届作成ツール.Globals.PATH_APP at a new temporary folder holding a copy of data/ and returns it.
+    ''' </summary>
+    Public Function NewAppData() As String
+        Dim dir As String = NewFolder()
+        Directory.CreateDirectory(Path.Combine(dir, "data"))
+        For Each f As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data"))
+            File.Copy(f, Path.Combine(dir, "data", Path.GetFileName(f)))
+        Next
+        治験計画届作成ツール.Globals.PATH_APP = dir
+        Return dir
+    End Function
+
+    Public Function NewFolder() As String
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "clin-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Return dir
+    End Function
+
+    ''' <summary>Shows the form as the user sees it and clicks the button.</summary>
+    Public Sub Click(ByVal btn As Button)
+        Dim f As Form = btn.FindForm()
+        If Not f.Visible Then f.Show()
+        Application.DoEvents()
+        btn.PerformClick()
+    End Sub
+
+    ''' <summary>Finds a control by name anywhere inside the parent.</summary>
+    Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
+        Return CType(parent.Controls.Find(name, True).First(), T)
+    End Function
+
+    Public Function Load(ByVal xmlPath As String) As XmlDocument
+        Dim doc As New XmlDocument
+        doc.Load(xmlPath)
+        Return doc
+    End Function
+
+    ''' <summary>Makes a new 治験届 file from the template as 新規 does, and loads it into XML_DATA.</summary>
+    Public Function NewNotice(Optional ByVal template As String = Nothing) As String
+        Dim file As String = Path.Combine(NewFolder(), "n.xml")
+        治験計画届作成ツール.Globals.PATH_SAVE_XML = file
+        治験計画届作成ツール.Globals.XML_DATA.LoadXml(If(template, Global.治験計画届作成ツール.My.Resources.XML_TEMPLATE))
+        ClinXml.saveClinXML()
+        治験計画届作成ツール.Globals.DOC_TYPE = If(template Is Nothing, "治験届", "開発中止届")
+        Return file
+    End Function
+
+    Public Function Text(ByVal xpath As String, Optional ByVal index As Integer = 0) As String
+        Dim n As XmlNode = 治験計画届作成ツール.Globals.XML_DATA.SelectNodes(xpath)(index)
+        Return If(n?.SelectSingleNode("./text()")?.Value, "")
+    End Function
+End Module
+
+''' <summary>
+''' While alive, answers each message box (recording its text) and hands each modal form to the
+''' handler queued for its type. A modal form with no handler is closed and recorded as unexpected.
+''' </summary>
+Public Class Dialogs
+    Implements IDisposable
+
+    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Unexpected As New List(Of String)
+    ''' <summary>Answers for the message boxes in turn; Yes when none is left.</summary>
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+    Private ReadOnly handlers As New Dictionary(Of Type, Queue(Of Action(Of Form)))
+    Private ReadOnly seen As New HashSet(Of Form)
+    Private WithEvents timer As New Timer With {.Interval = 40}
+
+    Public Sub New(ParamArray answers() As DialogResult)
+        For Each a As DialogResult In answers
+            Me.Answers.Enqueue(a)
+        Next
+        timer.Start()
+    End Sub
+
+    Public Function [On](Of T As Form)(ByVal handler As Action(Of T)) As Dialogs
+        If Not handlers.ContainsKey(GetType(T)) Then handlers(GetType(T)) = New Queue(Of Action(Of Form))
+        handlers(GetType(T)).Enqueue(Sub(f) handler(CType(f, T)))
+        Return Me
+    End Function
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If seen.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
+            seen.Add(f)
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
+            ElseIf handlers.ContainsKey(f.GetType()) AndAlso handlers(f.GetType()).Count > 0 Then
+                handlers(f.GetType()).Dequeue()(f)
+            Else
+                Unexpected.Add(f.GetType().Name)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Stop()
+        timer.Dispose()
+    End Sub
+End Class
