@@ -96,7 +96,11 @@ Public Class Dialogs
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
             ElseIf handlers.ContainsKey(f.GetType()) AndAlso handlers(f.GetType()).Count > 0 Then
-                handlers(f.GetType()).Dequeue()(f)
+                ' Run from the message loop, not inside the tick: a tick does not fire again while
+                ' it runs, so the dialogs that the handler opens would never be answered.
+                Dim handler As Action(Of Form) = handlers(f.GetType()).Dequeue()
+                Dim target As Form = f
+                f.BeginInvoke(New MethodInvoker(Sub() Run(handler, target)))
             Else
                 Unexpected.Add(f.GetType().Name)
                 f.Close()
@@ -104,8 +108,21 @@ Public Class Dialogs
         Next
     End Sub
 
+    Private failure As Exception
+
+    Private Sub Run(ByVal handler As Action(Of Form), ByVal f As Form)
+        Try
+            handler(f)
+        Catch ex As Exception
+            If failure Is Nothing Then failure = ex
+            If Not f.IsDisposed Then f.Close()
+        End Try
+    End Sub
+
+    ' Stops answering, and rethrows the first failure of a handler.
     Public Sub Dispose() Implements IDisposable.Dispose
         timer.Stop()
         timer.Dispose()
+        If failure IsNot Nothing Then Throw New Exception("dialog handler failed", failure)
     End Sub
 End Class
