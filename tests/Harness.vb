@@ -33,6 +33,27 @@ Public Module Harness
         btn.PerformClick()
     End Sub
 
+    ''' <summary>Runs a click handler of a form that is not shown, such as Fm01_TOP, whose Load
+    ''' holds the licence check.</summary>
+    Public Sub Raise(ByVal item As Object)
+        item.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Writes an executable shell script.</summary>
+    Public Function Script(ByVal file As String, ByVal body As String) As String
+        IO.File.WriteAllText(file, "#!/bin/sh" & vbLf & body & vbLf)
+        Process.Start("chmod", "+x " & file).WaitForExit()
+        Return file
+    End Function
+
+    Public Function WaitFor(ByVal file As String) As String
+        For i As Integer = 1 To 100
+            If IO.File.Exists(file) AndAlso IO.File.ReadAllText(file).EndsWith(vbLf) Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Return IO.File.ReadAllText(file)
+    End Function
+
     ''' <summary>Finds a control by name anywhere inside the parent.</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         Return CType(parent.Controls.Find(name, True).First(), T)
