@@ -203,6 +203,7 @@ Public Class Fm10_outputWord
                     doc.Range.Shading.BackgroundPatternColor = color
                 ElseIf text.Contains("【追加理由】") Or text.Contains("【削除理由】") Then
                     doc.Range.Shading.BackgroundPatternColor = color
+                    shuflg = True
                     spcCnt = spccntTmp
                 End If
 
