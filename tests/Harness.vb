@@ -54,6 +54,26 @@ Public Module Harness
         Return IO.File.ReadAllText(file)
     End Function
 
+    ''' <summary>Double-clicks a grid row as the user does.</summary>
+    Public Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
+        Dim f As Form = grid.FindForm()
+        If Not f.Visible Then f.Show()
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    ''' <summary>The 変更情報 button whose Tag names the element.</summary>
+    Public Function ChangeButton(ByVal f As Form, ByVal tag As String) As Button
+        Return AllControls(f).OfType(Of Button).First(Function(b) b.Text = "変更情報" AndAlso CStr(b.Tag) = tag)
+    End Function
+
+    Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    Public Function Rows(ByVal grid As DataGridView) As String()()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray()).ToArray()
+    End Function
+
     ''' <summary>Finds a control by name anywhere inside the parent.</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         Return CType(parent.Controls.Find(name, True).First(), T)
