@@ -71,6 +71,7 @@ Public Module Harness
     End Function
 
     Public Function Rows(ByVal grid As DataGridView) As String()()
+        If Not grid.FindForm().Visible Then grid.FindForm().Show()
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells.Cast(Of DataGridViewCell).Select(Function(c) CStr(c.Value)).ToArray()).ToArray()
     End Function
 
