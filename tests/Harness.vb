@@ -114,7 +114,7 @@ Public Class Dialogs
     ''' <summary>Answers for the message boxes in turn; Yes when none is left.</summary>
     Public ReadOnly Answers As New Queue(Of DialogResult)
     Private ReadOnly handlers As New Dictionary(Of Type, Queue(Of Action(Of Form)))
-    Private ReadOnly seen As New HashSet(Of Form)
+    Private ReadOnly seen As New Dictionary(Of Form, DateTime)
     Private WithEvents timer As New Timer With {.Interval = 40}
 
     Public Sub New(ParamArray answers() As DialogResult)
@@ -132,8 +132,13 @@ Public Class Dialogs
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If seen.Contains(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
-            seen.Add(f)
+            If seen.ContainsKey(f) AndAlso f.Modal AndAlso DateTime.Now - seen(f) > TimeSpan.FromSeconds(20) Then
+                ' A dialog the handler left open would hang the test: close it and fail.
+                If failure Is Nothing Then failure = New Exception(f.GetType().Name & " was left open")
+                f.Close()
+            End If
+            If seen.ContainsKey(f) OrElse Not f.Visible OrElse Not f.Modal Then Continue For
+            seen(f) = DateTime.Now
             If f.GetType().Name = "MessageBoxForm" Then
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                 f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.Yes)
