@@ -349,10 +349,7 @@ Public Class Fm11_99_LoopInputForm
                     End With
                 ElseIf TypeOf iObj Is ComboBox Then
                     With CType(iObj, ComboBox)
-                        ' Only combos of the DropDown style are passed to delXmlTextLoop.
-                        If (.DropDownStyle = ComboBoxStyle.DropDown) Then
-                            lastFlg = ClinXml.delXmlTextLoop(MY_XPATH & "/" & .Tag, ROW_INDEX)
-                        End If
+                        lastFlg = ClinXml.delXmlTextLoop(MY_XPATH & "/" & .Tag, ROW_INDEX)
                     End With
                 End If
             Next
