@@ -1,18 +1,9 @@
 Public Class CombinationTests
 
-    Private Shared ReadOnly Property Data As XmlDocument
-        Get
-            Return 治験計画届作成ツール.Globals.XML_DATA
-        End Get
-    End Property
-
     ''' <summary>A notice with two items, 医薬品 and 医療機器.</summary>
     Private Shared Function TwoItems() As String
         Dim file As String = NewNotice()
-        Dim items As XmlElement = Data.SelectSingleNode(TagInfo.Path_主たる被験薬以外の情報)
-        For Each child As XmlNode In items.SelectNodes("*[not(self::VARIABLELABEL)]").Cast(Of XmlNode).ToList()
-            items.AppendChild(child.CloneNode(True))
-        Next
+        AddEntry(Data.SelectSingleNode(TagInfo.Path_主たる被験薬以外の情報))
         For i As Integer = 0 To 1
             ClinXml.setXmlTextData(TagInfo.Tag_主たる被験薬以外の情報_順序番号(1), CStr(i + 1), i)
             ClinXml.setXmlTextData(TagInfo.Tag_主たる被験薬以外の情報_製品の別(1), {"医薬品", "医療機器"}(i), i)

@@ -69,7 +69,7 @@ Public Class CommonInfoTests
                                                           c.btn_Save.PerformClick()
                                                       End Sub)
         Assert.Equal({"変更区分を選択してください", "変更日を入力してください", "変更理由を入力してください"}, msgs)
-        Dim el As XmlElement = 治験計画届作成ツール.Globals.XML_DATA.SelectSingleNode(TagInfo.Tag_治験成分記号(1))
+        Dim el As XmlElement = Data.SelectSingleNode(TagInfo.Tag_治験成分記号(1))
         Assert.Equal("UPDATE", el.GetAttribute("STATUS"))
         Assert.Equal({"VARIABLELABEL", "CHANGEDATE", "CHANGEREASON", "#text"}, el.ChildNodes.Cast(Of XmlNode).Select(Function(n) n.Name))
         Assert.Equal("主たる被験薬の治験成分記号" & "20261101" & "誤記修正" & "ABC-1", el.InnerText)
@@ -90,8 +90,8 @@ Public Class CommonInfoTests
     Public Sub ASerialNumberIsAppendedOrDeletedNeverUpdated()
         NewAppData()
         NewNotice()
-        Dim serial As XmlElement = 治験計画届作成ツール.Globals.XML_DATA.SelectSingleNode(TagInfo.Path_備考 & "/SERIALNO1")
-        Dim c As New Fm92_ChangeInfo(serial, 治験計画届作成ツール.Globals.XML_DATA)
+        Dim serial As XmlElement = Data.SelectSingleNode(TagInfo.Path_備考 & "/SERIALNO1")
+        Dim c As New Fm92_ChangeInfo(serial, Data)
         Assert.Equal({"追加(APPEND)", "削除(DELETE)"}, c.cb_変更区分.Items.Cast(Of String))
         c.cb_変更区分.SelectedIndex = 1
         c.tb_変更日.Text = "20261101"
@@ -99,7 +99,7 @@ Public Class CommonInfoTests
         Click(c.btn_Save)
         Assert.Equal("DELETE", serial.GetAttribute("STATUS"))
         serial.SetAttribute("STATUS", "UPDATE")
-        c = New Fm92_ChangeInfo(serial, 治験計画届作成ツール.Globals.XML_DATA)
+        c = New Fm92_ChangeInfo(serial, Data)
         Assert.Equal(Drawing.Color.Red, c.cb_変更区分.BackColor)
         Assert.Equal("", c.cb_変更区分.Text)
         c.Dispose()

@@ -90,14 +90,27 @@ Public Module Harness
     Public Function NewNotice(Optional ByVal template As String = Nothing) As String
         Dim file As String = Path.Combine(NewFolder(), "n.xml")
         治験計画届作成ツール.Globals.PATH_SAVE_XML = file
-        治験計画届作成ツール.Globals.XML_DATA.LoadXml(If(template, Global.治験計画届作成ツール.My.Resources.XML_TEMPLATE))
+        Data.LoadXml(If(template, Global.治験計画届作成ツール.My.Resources.XML_TEMPLATE))
         ClinXml.saveClinXML()
         治験計画届作成ツール.Globals.DOC_TYPE = If(template Is Nothing, "治験届", "開発中止届")
         Return file
     End Function
 
+    Public ReadOnly Property Data As XmlDocument
+        Get
+            Return 治験計画届作成ツール.Globals.XML_DATA
+        End Get
+    End Property
+
+    ''' <summary>Gives a repeating group one more entry, a copy of all it holds but its label.</summary>
+    Public Sub AddEntry(ByVal group As XmlNode)
+        For Each child As XmlNode In group.SelectNodes("*[not(self::VARIABLELABEL)]").Cast(Of XmlNode).ToList()
+            group.AppendChild(child.CloneNode(True))
+        Next
+    End Sub
+
     Public Function Text(ByVal xpath As String, Optional ByVal index As Integer = 0) As String
-        Dim n As XmlNode = 治験計画届作成ツール.Globals.XML_DATA.SelectNodes(xpath)(index)
+        Dim n As XmlNode = Data.SelectNodes(xpath)(index)
         Return If(n?.SelectSingleNode("./text()")?.Value, "")
     End Function
 End Module

@@ -28,12 +28,6 @@ Public Class InfoNoteTests
         Return CType(GetType(TagInfo).GetField("Tag_" & field).GetValue(Nothing), String())(TagInfo.KEY_XPATH)
     End Function
 
-    Private Shared ReadOnly Property Data As XmlDocument
-        Get
-            Return 治験計画届作成ツール.Globals.XML_DATA
-        End Get
-    End Property
-
     <Fact>
     Public Sub EveryFieldAndComboLoadsAndSavesWithItsCode()
         NewAppData()
@@ -78,10 +72,7 @@ Public Class InfoNoteTests
 
     ''' <summary>Gives the template's REMARKS group two entries.</summary>
     Private Shared Sub TwoRemarks()
-        Dim remarks As XmlElement = Data.SelectSingleNode(TagInfo.Path_備考)
-        For Each child As XmlNode In remarks.SelectNodes("SERIALNO1|DETAIL")
-            remarks.AppendChild(child.CloneNode(True))
-        Next
+        AddEntry(Data.SelectSingleNode(TagInfo.Path_備考))
         ClinXml.setXmlTextData(TagInfo.Path_備考 & "/SERIALNO1", "1", 0)
         ClinXml.setXmlTextData(TagInfo.Path_備考 & "/DETAIL", "一", 0)
         ClinXml.setXmlTextData(TagInfo.Path_備考 & "/SERIALNO1", "2", 1)

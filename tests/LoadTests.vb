@@ -57,9 +57,7 @@ Public Class LoadTests
         code.SetAttribute("STATUS", "UPDATE")
         code.InnerXml &= "<CHANGEDATE>20260101</CHANGEDATE><CHANGEREASON>誤記</CHANGEREASON>ABC-1"
         Dim remarks As XmlElement = doc.SelectSingleNode(TagInfo.Path_備考)
-        For Each child As XmlNode In remarks.SelectNodes("SERIALNO1|DETAIL")
-            remarks.AppendChild(child.CloneNode(True))
-        Next
+        AddEntry(remarks)
         SetText(doc, TagInfo.Path_備考 & "/SERIALNO1", "1", 0)
         SetText(doc, TagInfo.Path_備考 & "/DETAIL", "keep", 0)
         SetText(doc, TagInfo.Path_備考 & "/SERIALNO1", "2", 1)

@@ -1,26 +1,15 @@
 Public Class MedicalInstitutTests
 
-    Private Shared ReadOnly Property Data As XmlDocument
-        Get
-            Return 治験計画届作成ツール.Globals.XML_DATA
-        End Get
-    End Property
-
     ''' <summary>A notice with two sites, A病院 and B病院; B病院 has two investigators.</summary>
     Private Shared Function TwoSites() As String
         Dim file As String = NewNotice()
-        Dim sites As XmlElement = Data.SelectSingleNode(TagInfo.Path_実施医療機関ごとの事項)
-        For Each child As XmlNode In sites.SelectNodes("*[not(self::VARIABLELABEL)]").Cast(Of XmlNode).ToList()
-            sites.AppendChild(child.CloneNode(True))
-        Next
+        AddEntry(Data.SelectSingleNode(TagInfo.Path_実施医療機関ごとの事項))
         For i As Integer = 0 To 1
             ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_順序番号(1), CStr(i + 1), i)
             ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(1), "AB"(i) & "病院", i)
         Next
         Dim investigators As XmlElement = Data.SelectNodes(TagInfo.Path_実施医療機関ごとの事項_責任医師に関する情報)(1)
-        For Each child As XmlNode In investigators.SelectNodes("*[not(self::VARIABLELABEL)]").Cast(Of XmlNode).ToList()
-            investigators.AppendChild(child.CloneNode(True))
-        Next
+        AddEntry(investigators)
         For i As Integer = 0 To 1
             ClinXml.setXmlTextData(investigators.SelectNodes("SERIALNO2")(i), CStr(i + 1))
             ClinXml.setXmlTextData(investigators.SelectNodes("CHIEFINVEST_NAME")(i), "医師" & (i + 1))

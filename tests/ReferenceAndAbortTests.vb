@@ -2,12 +2,6 @@ Imports R = 治験計画届作成ツール.My.Resources
 
 Public Class ReferenceAndAbortTests
 
-    Private Shared ReadOnly Property Data As XmlDocument
-        Get
-            Return 治験計画届作成ツール.Globals.XML_DATA
-        End Get
-    End Property
-
     Private Shared Sub Fill(ByVal f As Form, ByVal values As String())
         Find(Of TextBox)(f, "tb_順序番号").Text = values(0)
         Find(Of ComboBox)(f, "cb_医薬品／医療機器／再生医療等製品の別").SelectedItem = values(1)

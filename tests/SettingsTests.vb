@@ -59,7 +59,7 @@ Public Class SettingsTests
         Assert.Equal({"誤記修正", "症例追加"}, New SettingOperation().getChangeReason())
 
         NewNotice()
-        Dim info As New Fm92_ChangeInfo(治験計画届作成ツール.Globals.XML_DATA.SelectSingleNode(TagInfo.Tag_治験成分記号(1)), 治験計画届作成ツール.Globals.XML_DATA)
+        Dim info As New Fm92_ChangeInfo(Data.SelectSingleNode(TagInfo.Tag_治験成分記号(1)), Data)
         Assert.Equal({"誤記修正", "症例追加"}, info.cb_変更理由.Items.Cast(Of String))
         info.Dispose()
     End Sub

@@ -46,10 +46,10 @@ Public Class WordTests
         Dim file As String = NewNotice()
         ClinXml.setXmlTextData(TagInfo.Tag_届出年月日(1), "20261201")
         ClinXml.setXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の名称(1), "テスト製薬")
-        Dim code As XmlElement = 治験計画届作成ツール.Globals.XML_DATA.SelectSingleNode(TagInfo.Tag_治験成分記号(1))
+        Dim code As XmlElement = Data.SelectSingleNode(TagInfo.Tag_治験成分記号(1))
         code.SetAttribute("STATUS", "UPDATE")
         code.InnerXml &= "<CHANGEDATE>20261101</CHANGEDATE><CHANGEREASON>誤記修正</CHANGEREASON>ABC-1"
-        Dim remarks As XmlElement = 治験計画届作成ツール.Globals.XML_DATA.SelectSingleNode(TagInfo.Path_備考)
+        Dim remarks As XmlElement = Data.SelectSingleNode(TagInfo.Path_備考)
         remarks.InnerXml &= "<SERIALNO1 STATUS=""APPEND""><VARIABLELABEL>順序番号</VARIABLELABEL><CHANGEDATE>20261102</CHANGEDATE><CHANGEREASON>追記</CHANGEREASON>2</SERIALNO1>" &
                             "<DETAIL STATUS=""NONE""><VARIABLELABEL>内容</VARIABLELABEL>追加した備考</DETAIL>"
         ClinXml.saveClinXML()
@@ -61,7 +61,7 @@ Public Class WordTests
         Assert.Equal({"届出年月日" & vbTab & "20261201", "独立行政法人医薬品医療機器総合機構理事長　殿", "届出者の名称" & vbTab & "テスト製薬"}, texts.Take(3))
         Dim all As String = String.Concat(texts)
         Dim at As Integer = 0
-        For Each label As XmlNode In 治験計画届作成ツール.Globals.XML_DATA.SelectNodes("//VARIABLELABEL")
+        For Each label As XmlNode In Data.SelectNodes("//VARIABLELABEL")
             at = all.IndexOf(label.InnerText & vbTab & If(label.ParentNode.SelectSingleNode("./text()")?.Value, ""), at)
             Assert.True(at >= 0, label.InnerText)
         Next
