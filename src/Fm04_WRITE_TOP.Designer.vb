@@ -115,7 +115,7 @@ Partial Class Fm04_WRITE_TOP
         Me.lbl_FileName.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl_FileName.Location = New System.Drawing.Point(100, 53)
         Me.lbl_FileName.Name = "lbl_FileName"
-        Me.lbl_FileName.Size = New System.Drawing.Size(320, 12)
+        Me.lbl_FileName.Size = New System.Drawing.Size(320, 16)
         Me.lbl_FileName.TabIndex = 8
         Me.lbl_FileName.Text = "xxx.xml"
         '
@@ -134,7 +134,7 @@ Partial Class Fm04_WRITE_TOP
         Me.lbl_Folder.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lbl_Folder.Location = New System.Drawing.Point(100, 27)
         Me.lbl_Folder.Name = "lbl_Folder"
-        Me.lbl_Folder.Size = New System.Drawing.Size(320, 12)
+        Me.lbl_Folder.Size = New System.Drawing.Size(320, 16)
         Me.lbl_Folder.TabIndex = 7
         Me.lbl_Folder.Text = "C:\xxx"
         '
