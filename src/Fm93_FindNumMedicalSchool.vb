@@ -14,7 +14,7 @@ Public Class Fm93_FindNumMedicalSchool
         tbNumMedical = parentFormButton
 
         '大学番号リスト読み込み
-        Using s As New StreamReader(Path.Combine(PATH_APP, "data/NumMedicalSchool.hdw"), False)
+        Using s As New StreamReader(Path.Combine(PATH_APP, PATH_NUMMEDICALSCHOOL), False)
             ' Each line holds the number, a tab, then the name. A repeated name keeps the last
             ' number, and a line without a tab throws.
             While s.Peek() >= 0

@@ -12,7 +12,7 @@ Public Class Fm95_FindDrugNumber
         tbDrugNumber = parentFormButton
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
         Using sr As New System.IO.StreamReader(System.IO.Path.Combine(PATH_APP, _
-                                                                       "data/DrugNumber.hdw"), False)
+                                                                       PATH_DRUGNUMBER), False)
             Do While sr.Peek() >= 0
                 Dim tmp() As String = Split(sr.ReadLine, vbTab)
 

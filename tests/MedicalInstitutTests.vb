@@ -76,7 +76,7 @@ Public Class MedicalInstitutTests
     <Fact>
     Public Sub ASitesLoopGridsWorkForThatSiteOnly()
         Dim dir As String = NewAppData()
-        IO.File.WriteAllText(Path.Combine(dir, "data", "NumMedicalSchool.hdw"), "101" & vbTab & "甲大学" & vbLf & "102" & vbTab & "乙大学" & vbLf)
+        IO.File.WriteAllText(Path.Combine(dir, 治験計画届作成ツール.Globals.PATH_NUMMEDICALSCHOOL), "101" & vbTab & "甲大学" & vbLf & "102" & vbTab & "乙大学" & vbLf)
         TwoSites()
         Dim site As New Fm07_01_InfoEachMedicalInstitut(1)
         Dim grid As DataGridView = site.dgv_責任医師に関する情報
