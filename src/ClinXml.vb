@@ -17,10 +17,12 @@ Public Class ClinXml
         End With
 
         'XMLを書き込む
-        XML_DATA.Save(w)
-
-        'ファイルを閉じる
-        w.Close()
+        Try
+            XML_DATA.Save(w)
+        Finally
+            'ファイルを閉じる
+            w.Close()
+        End Try
 
     End Sub
 

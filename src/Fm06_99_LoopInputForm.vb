@@ -187,8 +187,7 @@ Public Class Fm06_99_LoopInputForm
                             End With
                             GroupBox1.Controls.Add(newTextBox)
 
-                        Case ("Combo")
-                        Case ("ComboInput")
+                        Case ("Combo"), ("ComboInput")
                             Dim newCombobox As New ComboBox
                             With newCombobox
                                 .Name = "cb_" & child.SelectSingleNode("./VARIABLELABEL").InnerText

@@ -56,6 +56,7 @@ Public Class Fm10_outputWord
                 End If
         End Select
 
+        Dim oApplication As Word.Application = Nothing
         Try
             Dim saveWordPath As String
             Dim htmlData As String = String.Empty
@@ -155,9 +156,9 @@ Public Class Fm10_outputWord
             '出力パス指定
             saveWordPath = System.IO.Path.GetDirectoryName(xmlPath) & "/" & System.IO.Path.GetFileNameWithoutExtension(xmlPath) & ".docx"
 
-            ' Word runs hidden. It is closed and quit after saving so no instance is left running
-            ' on success.
-            Dim oApplication As Word.Application = CreateObject("Word.Application")
+            ' Word runs hidden. It is closed and quit after saving, or quit without saving on a
+            ' failure, so no instance is left running.
+            oApplication = CreateObject("Word.Application")
             oApplication.Visible = False
             Dim oDocument As Word.Document = oApplication.Documents.Add
             Dim oParagraph As Word.Paragraph = oDocument.Content.Paragraphs.Add
@@ -247,6 +248,7 @@ Public Class Fm10_outputWord
             Close()
 
         Catch ex As Exception
+            If oApplication IsNot Nothing Then oApplication.Quit(False)
             MsgBox("Word変換に失敗しました。")
             Exit Sub
         End Try

@@ -89,9 +89,9 @@ Public Class UseExcel
                 End If
             Next
 
-            xp3_1 = CType(xlSheet.Cells(1, 1), Excel.Range)
-            xp3_2 = CType(xlSheet.Cells(maxRow, maxCol), Excel.Range)
-            ' The range always starts at the sheet's cell A1.
+            xp3_1 = CType(xxlUsedRange_Sheet3(1, 1), Excel.Range)
+            xp3_2 = CType(xxlUsedRange_Sheet3(maxRow, maxCol), Excel.Range)
+            ' The range starts at the used range's first cell, where the scan above counted from.
             xxlDataRange_Sheet3 = xlSheet.Range(xp3_1, xp3_2)
 
             ArrayData = CType(xxlDataRange_Sheet3.Value, Object(,))

@@ -29,7 +29,6 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Class Worksheet
         Public ReadOnly Property UsedRange As Range
-        Public ReadOnly Property Cells As Range
         Public ReadOnly Property Range(ByVal cell1 As Object, ByVal cell2 As Object) As Range
             Get
                 Return Nothing

@@ -24,7 +24,7 @@ Namespace Microsoft.Office.Interop.Word
     Public Class Application
         Public Property Visible As Boolean
         Public ReadOnly Property Documents As New Documents
-        Public Sub Quit()
+        Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing)
         End Sub
     End Class
 
