@@ -1,6 +1,107 @@
 Partial Class Fm06_00_InfoNote
     Inherits System.Windows.Forms.Form
 
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_変更回数 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_届出年月日 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_中止理由 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_その後の対応状況 As System.Windows.Forms.TextBox
+    Friend WithEvents tb_中止日年月日 As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Add_InfoNameAddressManufactPlant As System.Windows.Forms.Button
+    Friend WithEvents dgv_製造所又は営業所の名称及び所在地 As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents dgv_剤形コード情報 As System.Windows.Forms.DataGridView
+    Friend WithEvents btn_Add_InfoDosageFormCode As System.Windows.Forms.Button
+    Friend WithEvents tb_成分及び分量 As System.Windows.Forms.TextBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents btn_Save As System.Windows.Forms.Button
+    Friend WithEvents btn_close As System.Windows.Forms.Button
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_製造方法 As System.Windows.Forms.TextBox
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_予定される用法及び用量 As System.Windows.Forms.TextBox
+    Friend WithEvents dgv_投与経路コード情報1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_薬効分類番号 As System.Windows.Forms.TextBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents tb_予定される効能又は効果 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents btn_Add_InfoAdminRouteCode As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_順序番号 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_名称 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 所在地1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_所在地2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents col_業者コード As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_目的 As System.Windows.Forms.TextBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents tb_実施計画書識別記号 As System.Windows.Forms.TextBox
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_予定被験者数_合計 As System.Windows.Forms.TextBox
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents tb_予定被験者数_被験薬 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents tb_対象疾患 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_用法及び用量 As System.Windows.Forms.TextBox
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Add_InfoDosageAdmin_InfoAdminRouteCode As System.Windows.Forms.Button
+    Friend WithEvents dgv_投与経路コード情報2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents tb_終了日年月日 As System.Windows.Forms.TextBox
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button15 As System.Windows.Forms.Button
+    Friend WithEvents tb_開始日年月日 As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents tb_有償の理由等 As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Button17 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Add_ChargeOutPersonClinTrial As System.Windows.Forms.Button
+    Friend WithEvents dgv_治験の費用負担者 As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Add_InfoCro As System.Windows.Forms.Button
+    Friend WithEvents dgv_治験の依頼及び管理に係る業務の一部を受託する者の氏名住所及び委託する業務の範囲 As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_Add_InfoCoordInvestigator As System.Windows.Forms.Button
     Friend WithEvents dgv_治験調整医師又は治験調整委員会構成医師に関する情報 As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
@@ -98,5 +199,4 @@ Partial Class Fm06_00_InfoNote
     Friend WithEvents cb_コンパニオン_該当 As System.Windows.Forms.ComboBox
     Friend WithEvents cb_コンビ_該当 As System.Windows.Forms.ComboBox
     Friend WithEvents cb_臨床試験_該当 As System.Windows.Forms.ComboBox
-
 End Class
