@@ -44,7 +44,7 @@ Public Class CreateQUANTITIESINVESTPRODUCT
         ' Sites are matched on this text. The position found is reused to pick the site's quantity
         ' block, its INFOSUBINVESTIGATOR node and its subject counts, so all of these lists must
         ' be in the same site order.
-        Dim xItemList1 As XmlNodeList = Globals.XML_DATA.SelectNodes(Tag_実施医療機関順序番号(1)) '実施医療機関　仮定
+        Dim xItemList1 As XmlNodeList = Globals.XML_DATA.SelectNodes(Tag_実施医療機関順序番号(KEY_XPATH)) '実施医療機関　仮定
         fromxDocument = New XmlDocument()
 
         fromxDocument.LoadXml(My.Resources.XML_TEMPLATE)
@@ -127,9 +127,9 @@ Public Class CreateQUANTITIESINVESTPRODUCT
                     Dim xKey2 As String = Convert.ToString(array(y, 1))
                     Select Case xKey2
                         Case "実施医療機関予定被験者数"
-                            ClinXml.setXmlTextData(CType(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(1))(Index), XmlElement), Convert.ToString(array(y, x)))
+                            ClinXml.setXmlTextData(CType(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(TagInfo.KEY_XPATH))(Index), XmlElement), Convert.ToString(array(y, x)))
                         Case "実施医療機関被験者数"
-                            ClinXml.setXmlTextData(CType(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(1))(Index), XmlElement), Convert.ToString(array(y, x)))
+                            ClinXml.setXmlTextData(CType(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(TagInfo.KEY_XPATH))(Index), XmlElement), Convert.ToString(array(y, x)))
                     End Select
 
                 Next

@@ -41,7 +41,7 @@ Public Class Fm02_New
                 ' template.
                 XML_DATA.LoadXml(My.Resources.XML_END_TEMPLATE)
                 '書類選択画面で選択された書類を指定
-                ClinXml.setXmlTextData(Tag_届出分類(1), "開発中止届", 0)
+                ClinXml.setXmlTextData(Tag_届出分類(KEY_XPATH), "開発中止届", 0)
         End Select
 
         'セーブしてから遷移

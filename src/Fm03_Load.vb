@@ -285,20 +285,20 @@ Public Class Fm03_Load
             ' Converts the 治験届 copy into a discontinuation notice. It drops the sections a 治験届
             ' alone carries and sets 届出分類 to "開発中止届".
             If DOC_TYPE = "開発中止届" Then
-                delXmlTag(TagInfo.Tag_届出回数(1))
-                delXmlTag(TagInfo.Tag_当該治験計画届出受付番号(1))
-                delXmlTag(TagInfo.Tag_当該治験計画届出年月日(1))
-                delXmlTag(TagInfo.Tag_変更回数(1))
-                delXmlTag(TagInfo.Tag_30日調査対応被験薬区分(1))
-                delXmlTag(TagInfo.Tag_その後の対応状況(1))
+                delXmlTag(TagInfo.Tag_届出回数(TagInfo.KEY_XPATH))
+                delXmlTag(TagInfo.Tag_当該治験計画届出受付番号(TagInfo.KEY_XPATH))
+                delXmlTag(TagInfo.Tag_当該治験計画届出年月日(TagInfo.KEY_XPATH))
+                delXmlTag(TagInfo.Tag_変更回数(TagInfo.KEY_XPATH))
+                delXmlTag(TagInfo.Tag_30日調査対応被験薬区分(TagInfo.KEY_XPATH))
+                delXmlTag(TagInfo.Tag_その後の対応状況(TagInfo.KEY_XPATH))
                 delXmlTag("//CLINTRIALPLANNOTE/INFONOTE/INFONAMEADDRESSMANUFACTPLANT")
                 delXmlTag("//CLINTRIALPLANNOTE/INFONOTE/INFOINGREDIENTQUANTITY")
-                delXmlTag(TagInfo.Tag_製造方法(1))
+                delXmlTag(TagInfo.Tag_製造方法(TagInfo.KEY_XPATH))
                 delXmlTag("//CLINTRIALPLANNOTE/INFONOTE/INFOINTENDINDICATIONSEFFECTS")
                 delXmlTag("//CLINTRIALPLANNOTE/INFONOTE/INFOINTENDDOSAGEADMIN")
                 delXmlTag("//CLINTRIALPLANNOTE/INFONOTE/SUMMARYPROTOCOL")
 
-                delXmlTag(TagInfo.Tag_主たる被験薬_その他(1))
+                delXmlTag(TagInfo.Tag_主たる被験薬_その他(TagInfo.KEY_XPATH))
                 delXmlTag("//CLINTRIALPLANNOTE/INFONOTE/INFOFOREIGNMANUFACTURER")
                 delXmlTag("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT")
 
@@ -307,7 +307,7 @@ Public Class Fm03_Load
 
                 delXmlTag("//CLINTRIALPLANNOTE/INFOCOMBINATION")
                 delXmlTag("//CLINTRIALPLANNOTE/INFOREFCLINTRIALPLANNOTER")
-                setXmlTextData(TagInfo.Tag_届出分類(1), "開発中止届", 0)
+                setXmlTextData(TagInfo.Tag_届出分類(TagInfo.KEY_XPATH), "開発中止届", 0)
             End If
         End If
         ' Runs in every mode, including "編集" and the case where no mode is checked, when the

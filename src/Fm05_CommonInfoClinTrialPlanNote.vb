@@ -21,9 +21,8 @@ Public Class Fm05_CommonInfoClinTrialPlanNote
         common.setChangeInfoBtnColor(XML_DATA.SelectSingleNode(MY_XPATH), chgInfoButtonList, -1)
 
         With tb_治験成分記号
-            ' Index 1 of the tag info is passed as the XML key, index 4 as the maximum length.
-            .Text = ClinXml.getXmlTextData(TagInfo.Tag_治験成分記号(1))
-            .MaxLength = TagInfo.Tag_治験成分記号(4)
+            .Text = ClinXml.getXmlTextData(TagInfo.Tag_治験成分記号(TagInfo.KEY_XPATH))
+            .MaxLength = TagInfo.Tag_治験成分記号(TagInfo.KEY_LIMIT)
         End With
 
         With cb_治験の種類
@@ -31,7 +30,7 @@ Public Class Fm05_CommonInfoClinTrialPlanNote
             .Items.Add("2")
             ' Any stored value other than "1" or "2", including an empty one, selects "1", so
             ' saving then writes "1" into a blank trial type.
-            Select Case ClinXml.getXmlTextData(TagInfo.Tag_治験の種類(1))
+            Select Case ClinXml.getXmlTextData(TagInfo.Tag_治験の種類(TagInfo.KEY_XPATH))
                 Case "1"
                     .SelectedIndex = 0
                 Case "2"
@@ -42,13 +41,13 @@ Public Class Fm05_CommonInfoClinTrialPlanNote
         End With
 
         With tb_初回届出受付番号
-            .Text = ClinXml.getXmlTextData(TagInfo.Tag_初回届出受付番号(1))
-            .MaxLength = TagInfo.Tag_初回届出受付番号(4)
+            .Text = ClinXml.getXmlTextData(TagInfo.Tag_初回届出受付番号(TagInfo.KEY_XPATH))
+            .MaxLength = TagInfo.Tag_初回届出受付番号(TagInfo.KEY_LIMIT)
         End With
 
         With tb_初回届出年月日
-            .Text = ClinXml.getXmlTextData(TagInfo.Tag_初回届出年月日(1))
-            .MaxLength = TagInfo.Tag_初回届出年月日(4)
+            .Text = ClinXml.getXmlTextData(TagInfo.Tag_初回届出年月日(TagInfo.KEY_XPATH))
+            .MaxLength = TagInfo.Tag_初回届出年月日(TagInfo.KEY_LIMIT)
             ' Date fields accept only digits and are checked on leaving; the count field below
             ' gets the digit filter but no date check.
             AddHandler .KeyPress, New KeyPressEventHandler(AddressOf common.InputOnlyNumber)
@@ -56,19 +55,19 @@ Public Class Fm05_CommonInfoClinTrialPlanNote
         End With
 
         With tb_届出回数
-            .Text = ClinXml.getXmlTextData(TagInfo.Tag_届出回数(1))
-            .MaxLength = TagInfo.Tag_届出回数(4)
+            .Text = ClinXml.getXmlTextData(TagInfo.Tag_届出回数(TagInfo.KEY_XPATH))
+            .MaxLength = TagInfo.Tag_届出回数(TagInfo.KEY_LIMIT)
             AddHandler .KeyPress, New KeyPressEventHandler(AddressOf common.InputOnlyNumber)
         End With
 
         With tb_当該治験計画届出受付番号
-            .Text = ClinXml.getXmlTextData(TagInfo.Tag_当該治験計画届出受付番号(1))
-            .MaxLength = TagInfo.Tag_当該治験計画届出受付番号(4)
+            .Text = ClinXml.getXmlTextData(TagInfo.Tag_当該治験計画届出受付番号(TagInfo.KEY_XPATH))
+            .MaxLength = TagInfo.Tag_当該治験計画届出受付番号(TagInfo.KEY_LIMIT)
         End With
 
         With tb_当該治験計画届出年月日
-            .Text = ClinXml.getXmlTextData(TagInfo.Tag_当該治験計画届出年月日(1))
-            .MaxLength = TagInfo.Tag_当該治験計画届出年月日(4)
+            .Text = ClinXml.getXmlTextData(TagInfo.Tag_当該治験計画届出年月日(TagInfo.KEY_XPATH))
+            .MaxLength = TagInfo.Tag_当該治験計画届出年月日(TagInfo.KEY_LIMIT)
             AddHandler .KeyPress, New KeyPressEventHandler(AddressOf common.InputOnlyNumber)
             AddHandler .LostFocus, New EventHandler(AddressOf common.checkDate)
         End With
@@ -102,16 +101,16 @@ Public Class Fm05_CommonInfoClinTrialPlanNote
 
     ' 保存ボタンのイベント
     Private Sub btn_Save_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btn_Save.Click
-        ClinXml.setXmlTextData(TagInfo.Tag_治験成分記号(1), tb_治験成分記号.Text, 0)
-        ClinXml.setXmlTextData(TagInfo.Tag_治験の種類(1), cb_治験の種類.Text, 0)
+        ClinXml.setXmlTextData(TagInfo.Tag_治験成分記号(TagInfo.KEY_XPATH), tb_治験成分記号.Text, 0)
+        ClinXml.setXmlTextData(TagInfo.Tag_治験の種類(TagInfo.KEY_XPATH), cb_治験の種類.Text, 0)
 
-        ClinXml.setXmlTextData(TagInfo.Tag_初回届出受付番号(1), tb_初回届出受付番号.Text, 0)
-        ClinXml.setXmlTextData(TagInfo.Tag_初回届出年月日(1), tb_初回届出年月日.Text, 0)
+        ClinXml.setXmlTextData(TagInfo.Tag_初回届出受付番号(TagInfo.KEY_XPATH), tb_初回届出受付番号.Text, 0)
+        ClinXml.setXmlTextData(TagInfo.Tag_初回届出年月日(TagInfo.KEY_XPATH), tb_初回届出年月日.Text, 0)
 
-        ClinXml.setXmlTextData(TagInfo.Tag_届出回数(1), tb_届出回数.Text, 0)
+        ClinXml.setXmlTextData(TagInfo.Tag_届出回数(TagInfo.KEY_XPATH), tb_届出回数.Text, 0)
 
-        ClinXml.setXmlTextData(TagInfo.Tag_当該治験計画届出受付番号(1), tb_当該治験計画届出受付番号.Text, 0)
-        ClinXml.setXmlTextData(TagInfo.Tag_当該治験計画届出年月日(1), tb_当該治験計画届出年月日.Text, 0)
+        ClinXml.setXmlTextData(TagInfo.Tag_当該治験計画届出受付番号(TagInfo.KEY_XPATH), tb_当該治験計画届出受付番号.Text, 0)
+        ClinXml.setXmlTextData(TagInfo.Tag_当該治験計画届出年月日(TagInfo.KEY_XPATH), tb_当該治験計画届出年月日.Text, 0)
 
         ' All fields, changed or not, are written to the XML before the file is saved; if saving
         ' throws, Close is not reached.

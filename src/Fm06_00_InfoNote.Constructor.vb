@@ -51,10 +51,9 @@ Partial Public Class Fm06_00_InfoNote
         '各コントロールの属性設定
         '-----------------------------------------------------------------------------------------------------------------------------------------------------------
         With tb_届出年月日
-            ' Element 1 of each TagInfo entry is the key read from the XML. Element 4 becomes
-            ' MaxLength through CInt, which throws if that element is not numeric.
-            .Text = getXmlTextData(TagInfo.Tag_届出年月日(1))
-            .MaxLength = CInt(TagInfo.Tag_届出年月日(4))
+            ' The length limit becomes MaxLength through CInt, which throws if it is not numeric.
+            .Text = getXmlTextData(TagInfo.Tag_届出年月日(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_届出年月日(TagInfo.KEY_LIMIT))
             ' Date fields get two handlers: KeyPress filtering while typing, and common.checkDate
             ' when focus leaves the box. Text loaded from the XML above is not passed through
             ' either handler.
@@ -69,12 +68,12 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("治験中止届")
             ' This value is applied through Text instead of an index mapping like cb_届出区分's, so
             ' the stored text itself must match an item to select it.
-            .Text = getXmlTextData(TagInfo.Tag_届出分類(1))
-            .MaxLength = CInt(TagInfo.Tag_届出分類(4))
+            .Text = getXmlTextData(TagInfo.Tag_届出分類(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_届出分類(TagInfo.KEY_LIMIT))
         End With
         With tb_変更回数
-            .Text = getXmlTextData(TagInfo.Tag_変更回数(1))
-            .MaxLength = CInt(TagInfo.Tag_変更回数(4))
+            .Text = getXmlTextData(TagInfo.Tag_変更回数(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_変更回数(TagInfo.KEY_LIMIT))
             ' The change count gets the numeric key filter but no date check.
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
         End With
@@ -84,7 +83,7 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("2")
             .Items.Add("3")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_届出区分(1))
+            myString1 = getXmlTextData(TagInfo.Tag_届出区分(TagInfo.KEY_XPATH))
             If myString1 = "1" Then
                 ' The item index equals the stored code, because the blank item sits at index 0.
                 ' Empty or unknown values select the blank item.
@@ -102,55 +101,55 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("新有効成分")
             .Items.Add("新投与経路")
             .Items.Add("新医療用配合剤")
-            .Text = getXmlTextData(TagInfo.Tag_30日調査対応被験薬区分(1))
-            .MaxLength = CInt(TagInfo.Tag_30日調査対応被験薬区分(4))
+            .Text = getXmlTextData(TagInfo.Tag_30日調査対応被験薬区分(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_30日調査対応被験薬区分(TagInfo.KEY_LIMIT))
         End With
         With tb_中止日年月日
-            .Text = getXmlTextData(TagInfo.Tag_中止日年月日(1))
-            .MaxLength = CInt(TagInfo.Tag_中止日年月日(4))
+            .Text = getXmlTextData(TagInfo.Tag_中止日年月日(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_中止日年月日(TagInfo.KEY_LIMIT))
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
             AddHandler .LostFocus, AddressOf common.checkDate
         End With
         With tb_中止理由
-            .Text = getXmlTextData(TagInfo.Tag_中止理由(1))
-            .MaxLength = CInt(TagInfo.Tag_中止理由(4))
+            .Text = getXmlTextData(TagInfo.Tag_中止理由(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_中止理由(TagInfo.KEY_LIMIT))
         End With
         With tb_その後の対応状況
-            .Text = getXmlTextData(TagInfo.Tag_その後の対応状況(1))
-            .MaxLength = CInt(TagInfo.Tag_その後の対応状況(4))
+            .Text = getXmlTextData(TagInfo.Tag_その後の対応状況(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_その後の対応状況(TagInfo.KEY_LIMIT))
         End With
         With tb_成分及び分量
-            .Text = getXmlTextData(TagInfo.Tag_成分及び分量(1))
-            .MaxLength = CInt(TagInfo.Tag_成分及び分量(4))
+            .Text = getXmlTextData(TagInfo.Tag_成分及び分量(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_成分及び分量(TagInfo.KEY_LIMIT))
         End With
         With tb_製造方法
-            .Text = getXmlTextData(TagInfo.Tag_製造方法(1))
-            .MaxLength = CInt(TagInfo.Tag_製造方法(4))
+            .Text = getXmlTextData(TagInfo.Tag_製造方法(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_製造方法(TagInfo.KEY_LIMIT))
         End With
         With tb_予定される効能又は効果
-            .Text = getXmlTextData(TagInfo.Tag_予定される効能又は効果(1))
-            .MaxLength = CInt(TagInfo.Tag_予定される効能又は効果(4))
+            .Text = getXmlTextData(TagInfo.Tag_予定される効能又は効果(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_予定される効能又は効果(TagInfo.KEY_LIMIT))
         End With
         With tb_薬効分類番号
-            .Text = getXmlTextData(TagInfo.Tag_薬効分類番号(1))
-            .MaxLength = CInt(TagInfo.Tag_薬効分類番号(4))
+            .Text = getXmlTextData(TagInfo.Tag_薬効分類番号(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_薬効分類番号(TagInfo.KEY_LIMIT))
             ' The class number uses the same numeric key filter as the dates, so only keys the
             ' filter passes can be typed here.
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
         End With
         With tb_予定される用法及び用量
-            .Text = getXmlTextData(TagInfo.Tag_予定される用法及び用量(1))
-            .MaxLength = CInt(TagInfo.Tag_予定される用法及び用量(4))
+            .Text = getXmlTextData(TagInfo.Tag_予定される用法及び用量(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_予定される用法及び用量(TagInfo.KEY_LIMIT))
         End With
         With tb_備考
             ' This box reads the attached-documents remark tag. The separate REMARKS rows load
             ' into dgv_備考 further down.
-            .Text = getXmlTextData(TagInfo.Tag_届出書添付資料_備考(1))
-            .MaxLength = CInt(TagInfo.Tag_届出書添付資料_備考(4))
+            .Text = getXmlTextData(TagInfo.Tag_届出書添付資料_備考(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_届出書添付資料_備考(TagInfo.KEY_LIMIT))
         End With
         With tb_実施計画書識別記号
-            .Text = getXmlTextData(TagInfo.Tag_実施計画書識別記号(1))
-            .MaxLength = CInt(TagInfo.Tag_実施計画書識別記号(4))
+            .Text = getXmlTextData(TagInfo.Tag_実施計画書識別記号(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_実施計画書識別記号(TagInfo.KEY_LIMIT))
         End With
         With cb_開発の相
             .Items.Add("")
@@ -164,7 +163,7 @@ Partial Public Class Fm06_00_InfoNote
             ' The name myString1 can be declared again in each With block, because each With block
             ' is its own scope.
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_開発の相(1))
+            myString1 = getXmlTextData(TagInfo.Tag_開発の相(TagInfo.KEY_XPATH))
             ' Each stored code selects the item one place after it, because the blank item sits at
             ' index 0. For example, "3" selects index 4, "3：第Ⅲ相". Item order must stay in step
             ' with this chain, and any other value shows blank.
@@ -192,48 +191,48 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("探索的試験")
             .Items.Add("検証的試験")
             .Items.Add("治療的使用")
-            .Text = getXmlTextData(TagInfo.Tag_試験の種類(1))
-            .MaxLength = CInt(TagInfo.Tag_試験の種類(4))
+            .Text = getXmlTextData(TagInfo.Tag_試験の種類(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_試験の種類(TagInfo.KEY_LIMIT))
         End With
         With tb_目的
-            .Text = getXmlTextData(TagInfo.Tag_目的(1))
-            .MaxLength = CInt(TagInfo.Tag_目的(4))
+            .Text = getXmlTextData(TagInfo.Tag_目的(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_目的(TagInfo.KEY_LIMIT))
         End With
         With tb_予定被験者数_被験薬
-            .Text = getXmlTextData(TagInfo.Tag_予定被験者数_被験薬(1))
-            .MaxLength = CInt(TagInfo.Tag_予定被験者数_被験薬(4))
+            .Text = getXmlTextData(TagInfo.Tag_予定被験者数_被験薬(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_予定被験者数_被験薬(TagInfo.KEY_LIMIT))
             ' The planned subject counts for the test drug and in total are each limited on their
             ' own. No relation between them is applied here.
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
         End With
         With tb_予定被験者数_合計
-            .Text = getXmlTextData(TagInfo.Tag_予定被験者数_合計(1))
-            .MaxLength = CInt(TagInfo.Tag_予定被験者数_合計(4))
+            .Text = getXmlTextData(TagInfo.Tag_予定被験者数_合計(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_予定被験者数_合計(TagInfo.KEY_LIMIT))
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
         End With
         With tb_対象疾患
-            .Text = getXmlTextData(TagInfo.Tag_対象疾患(1))
-            .MaxLength = CInt(TagInfo.Tag_対象疾患(4))
+            .Text = getXmlTextData(TagInfo.Tag_対象疾患(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_対象疾患(TagInfo.KEY_LIMIT))
         End With
         With tb_用法及び用量
-            .Text = getXmlTextData(TagInfo.Tag_用法及び用量(1))
-            .MaxLength = CInt(TagInfo.Tag_用法及び用量(4))
+            .Text = getXmlTextData(TagInfo.Tag_用法及び用量(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_用法及び用量(TagInfo.KEY_LIMIT))
         End With
         With tb_開始日年月日
-            .Text = getXmlTextData(TagInfo.Tag_開始日年月日(1))
-            .MaxLength = CInt(TagInfo.Tag_開始日年月日(4))
+            .Text = getXmlTextData(TagInfo.Tag_開始日年月日(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_開始日年月日(TagInfo.KEY_LIMIT))
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
             AddHandler .LostFocus, AddressOf common.checkDate
         End With
         With tb_終了日年月日
-            .Text = getXmlTextData(TagInfo.Tag_終了日年月日(1))
-            .MaxLength = CInt(TagInfo.Tag_終了日年月日(4))
+            .Text = getXmlTextData(TagInfo.Tag_終了日年月日(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_終了日年月日(TagInfo.KEY_LIMIT))
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
             AddHandler .LostFocus, AddressOf common.checkDate
         End With
         With tb_有償の理由等
-            .Text = getXmlTextData(TagInfo.Tag_有償の理由等(1))
-            .MaxLength = CInt(TagInfo.Tag_有償の理由等(4))
+            .Text = getXmlTextData(TagInfo.Tag_有償の理由等(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_有償の理由等(TagInfo.KEY_LIMIT))
         End With
         With cb_カルタヘナ_該当
             .Items.Add("")
@@ -242,7 +241,7 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("第二種")
             .Items.Add("第一種及び第二種")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_カルタヘナ_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_カルタヘナ_該当(TagInfo.KEY_XPATH))
             ' Each stored text selects its own position in the list above. Reordering the items
             ' without changing this chain selects the wrong entry. A stored value not listed here
             ' is shown as blank.
@@ -259,8 +258,8 @@ Partial Public Class Fm06_00_InfoNote
             End If
         End With
         With tb_カルタヘナ_詳述
-            .Text = getXmlTextData(TagInfo.Tag_カルタヘナ_詳述(1))
-            .MaxLength = CInt(TagInfo.Tag_カルタヘナ_詳述(4))
+            .Text = getXmlTextData(TagInfo.Tag_カルタヘナ_詳述(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_カルタヘナ_詳述(TagInfo.KEY_LIMIT))
         End With
         With cb_生物由来_該当
             .Items.Add("")
@@ -272,7 +271,7 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("特定生物由来製品（見込み）")
             .Items.Add("特定生物由来製品（指定済み）")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_生物由来_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_生物由来_該当(TagInfo.KEY_XPATH))
             If myString1 = "該当なし" Then
                 cb_生物由来_該当.SelectedIndex = 1
             ElseIf myString1 = "生物由来製品（見込み）" Then
@@ -292,7 +291,7 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("該当なし")
             .Items.Add("該当あり")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_コンパニオン_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_コンパニオン_該当(TagInfo.KEY_XPATH))
             ' The yes/no combos below share one layout: blank, 該当なし, 該当あり. Any stored value other
             ' than these two texts shows as blank.
             If myString1 = "該当なし" Then
@@ -308,7 +307,7 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("該当なし")
             .Items.Add("該当あり")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_コンビ_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_コンビ_該当(TagInfo.KEY_XPATH))
             If myString1 = "該当なし" Then
                 cb_コンビ_該当.SelectedIndex = 1
             ElseIf myString1 = "該当あり" Then
@@ -318,8 +317,8 @@ Partial Public Class Fm06_00_InfoNote
             End If
         End With
         With tb_主たる被験薬_その他
-            .Text = getXmlTextData(TagInfo.Tag_主たる被験薬_その他(1))
-            .MaxLength = CInt(TagInfo.Tag_主たる被験薬_その他(4))
+            .Text = getXmlTextData(TagInfo.Tag_主たる被験薬_その他(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_主たる被験薬_その他(TagInfo.KEY_LIMIT))
         End With
         With cb_臨床試験_該当
             .Items.Add("")
@@ -328,7 +327,7 @@ Partial Public Class Fm06_00_InfoNote
             ' Index 3 is 主たる治験, placed after 拡大治験. The If chain must follow this order.
             .Items.Add("主たる治験")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_臨床試験_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_臨床試験_該当(TagInfo.KEY_XPATH))
             If myString1 = "該当なし" Then
                 cb_臨床試験_該当.SelectedIndex = 1
             ElseIf myString1 = "拡大治験" Then
@@ -344,7 +343,7 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("該当なし")
             .Items.Add("該当あり")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_国際共同治験_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_国際共同治験_該当(TagInfo.KEY_XPATH))
             If myString1 = "該当なし" Then
                 cb_国際共同治験_該当.SelectedIndex = 1
             ElseIf myString1 = "該当あり" Then
@@ -354,15 +353,15 @@ Partial Public Class Fm06_00_InfoNote
             End If
         End With
         With tb_国際共同治験_内容
-            .Text = getXmlTextData(TagInfo.Tag_国際共同治験_内容(1))
-            .MaxLength = CInt(TagInfo.Tag_国際共同治験_内容(4))
+            .Text = getXmlTextData(TagInfo.Tag_国際共同治験_内容(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_国際共同治験_内容(TagInfo.KEY_LIMIT))
         End With
         With cb_ゲノム_該当
             .Items.Add("")
             .Items.Add("該当なし")
             .Items.Add("該当あり")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_ゲノム_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_ゲノム_該当(TagInfo.KEY_XPATH))
             If myString1 = "該当なし" Then
                 cb_ゲノム_該当.SelectedIndex = 1
             ElseIf myString1 = "該当あり" Then
@@ -376,7 +375,7 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("該当なし")
             .Items.Add("該当あり")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_マイクロ_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_マイクロ_該当(TagInfo.KEY_XPATH))
             If myString1 = "該当なし" Then
                 cb_マイクロ_該当.SelectedIndex = 1
             ElseIf myString1 = "該当あり" Then
@@ -390,7 +389,7 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("該当なし")
             .Items.Add("該当あり")
             Dim myString1 As String
-            myString1 = getXmlTextData(TagInfo.Tag_併用機械器具_該当(1))
+            myString1 = getXmlTextData(TagInfo.Tag_併用機械器具_該当(TagInfo.KEY_XPATH))
             If myString1 = "該当なし" Then
                 cb_併用機械器具_該当.SelectedIndex = 1
             ElseIf myString1 = "該当あり" Then
@@ -400,8 +399,8 @@ Partial Public Class Fm06_00_InfoNote
             End If
         End With
         With tb_当該届出_その他
-            .Text = getXmlTextData(TagInfo.Tag_当該届出_その他(1))
-            .MaxLength = CInt(TagInfo.Tag_当該届出_その他(4))
+            .Text = getXmlTextData(TagInfo.Tag_当該届出_その他(TagInfo.KEY_XPATH))
+            .MaxLength = CInt(TagInfo.Tag_当該届出_その他(TagInfo.KEY_LIMIT))
         End With
 
         '-----------------------------------------------------------------------------------------------------------------------------------------------------------

@@ -27,94 +27,94 @@ Partial Public Class Fm06_00_InfoNote
 
     Private Sub btn_Save_Click(sender As System.Object, e As System.EventArgs) Handles btn_Save.Click
 
-        setXmlTextData(Tag_届出年月日(1), tb_届出年月日.Text, 0)
+        setXmlTextData(Tag_届出年月日(KEY_XPATH), tb_届出年月日.Text, 0)
 
-        setXmlTextData(Tag_届出分類(1), cb_届出分類.Text, 0)
+        setXmlTextData(Tag_届出分類(KEY_XPATH), cb_届出分類.Text, 0)
 
-        setXmlTextData(Tag_変更回数(1), tb_変更回数.Text, 0)
+        setXmlTextData(Tag_変更回数(KEY_XPATH), tb_変更回数.Text, 0)
 
-        setXmlTextData(Tag_届出区分(1), cb_届出区分.Text, 0)
+        setXmlTextData(Tag_届出区分(KEY_XPATH), cb_届出区分.Text, 0)
 
-        setXmlTextData(Tag_30日調査対応被験薬区分(1), cb_30日調査対応被験薬区分.Text, 0)
+        setXmlTextData(Tag_30日調査対応被験薬区分(KEY_XPATH), cb_30日調査対応被験薬区分.Text, 0)
         ' Only this field also sets the no-value marker. It is set for a blank selection and
         ' cleared otherwise, so it always matches the text just written.
         If cb_30日調査対応被験薬区分.Text = "" Then
-            setNoValue(Tag_30日調査対応被験薬区分(1), True, 0)
+            setNoValue(Tag_30日調査対応被験薬区分(KEY_XPATH), True, 0)
         Else
-            setNoValue(Tag_30日調査対応被験薬区分(1), False, 0)
+            setNoValue(Tag_30日調査対応被験薬区分(KEY_XPATH), False, 0)
         End If
 
-        setXmlTextData(Tag_中止日年月日(1), tb_中止日年月日.Text, 0)
+        setXmlTextData(Tag_中止日年月日(KEY_XPATH), tb_中止日年月日.Text, 0)
 
-        setXmlTextData(Tag_中止理由(1), tb_中止理由.Text, 0)
+        setXmlTextData(Tag_中止理由(KEY_XPATH), tb_中止理由.Text, 0)
 
-        setXmlTextData(Tag_その後の対応状況(1), tb_その後の対応状況.Text, 0)
+        setXmlTextData(Tag_その後の対応状況(KEY_XPATH), tb_その後の対応状況.Text, 0)
 
-        setXmlTextData(Tag_成分及び分量(1), tb_成分及び分量.Text, 0)
+        setXmlTextData(Tag_成分及び分量(KEY_XPATH), tb_成分及び分量.Text, 0)
 
-        setXmlTextData(Tag_製造方法(1), tb_製造方法.Text, 0)
+        setXmlTextData(Tag_製造方法(KEY_XPATH), tb_製造方法.Text, 0)
 
-        setXmlTextData(Tag_予定される効能又は効果(1), tb_予定される効能又は効果.Text, 0)
+        setXmlTextData(Tag_予定される効能又は効果(KEY_XPATH), tb_予定される効能又は効果.Text, 0)
 
-        setXmlTextData(Tag_薬効分類番号(1), tb_薬効分類番号.Text, 0)
+        setXmlTextData(Tag_薬効分類番号(KEY_XPATH), tb_薬効分類番号.Text, 0)
 
-        setXmlTextData(Tag_予定される用法及び用量(1), tb_予定される用法及び用量.Text, 0)
+        setXmlTextData(Tag_予定される用法及び用量(KEY_XPATH), tb_予定される用法及び用量.Text, 0)
 
-        setXmlTextData(Tag_実施計画書識別記号(1), tb_実施計画書識別記号.Text, 0)
+        setXmlTextData(Tag_実施計画書識別記号(KEY_XPATH), tb_実施計画書識別記号.Text, 0)
 
         ' Index 0 is the blank entry and saves an empty value. Later entries save their index
         ' minus one, so index 3 stores "2".
         If cb_開発の相.SelectedIndex = 0 Then
-            setXmlTextData(Tag_開発の相(1), "", 0)
+            setXmlTextData(Tag_開発の相(KEY_XPATH), "", 0)
         Else
-            setXmlTextData(Tag_開発の相(1), CStr(cb_開発の相.SelectedIndex - 1), 0)
+            setXmlTextData(Tag_開発の相(KEY_XPATH), CStr(cb_開発の相.SelectedIndex - 1), 0)
         End If
 
-        setXmlTextData(Tag_試験の種類(1), cb_試験の種類.Text, 0)
+        setXmlTextData(Tag_試験の種類(KEY_XPATH), cb_試験の種類.Text, 0)
 
-        setXmlTextData(Tag_目的(1), tb_目的.Text, 0)
+        setXmlTextData(Tag_目的(KEY_XPATH), tb_目的.Text, 0)
 
-        setXmlTextData(Tag_予定被験者数_被験薬(1), tb_予定被験者数_被験薬.Text, 0)
+        setXmlTextData(Tag_予定被験者数_被験薬(KEY_XPATH), tb_予定被験者数_被験薬.Text, 0)
 
-        setXmlTextData(Tag_予定被験者数_合計(1), tb_予定被験者数_合計.Text, 0)
+        setXmlTextData(Tag_予定被験者数_合計(KEY_XPATH), tb_予定被験者数_合計.Text, 0)
 
-        setXmlTextData(Tag_対象疾患(1), tb_対象疾患.Text, 0)
+        setXmlTextData(Tag_対象疾患(KEY_XPATH), tb_対象疾患.Text, 0)
 
-        setXmlTextData(Tag_用法及び用量(1), tb_用法及び用量.Text, 0)
+        setXmlTextData(Tag_用法及び用量(KEY_XPATH), tb_用法及び用量.Text, 0)
 
-        setXmlTextData(Tag_開始日年月日(1), tb_開始日年月日.Text, 0)
+        setXmlTextData(Tag_開始日年月日(KEY_XPATH), tb_開始日年月日.Text, 0)
 
-        setXmlTextData(Tag_終了日年月日(1), tb_終了日年月日.Text, 0)
+        setXmlTextData(Tag_終了日年月日(KEY_XPATH), tb_終了日年月日.Text, 0)
 
-        setXmlTextData(Tag_有償の理由等(1), tb_有償の理由等.Text, 0)
+        setXmlTextData(Tag_有償の理由等(KEY_XPATH), tb_有償の理由等.Text, 0)
 
-        setXmlTextData(Tag_カルタヘナ_該当(1), cb_カルタヘナ_該当.Text, 0)
+        setXmlTextData(Tag_カルタヘナ_該当(KEY_XPATH), cb_カルタヘナ_該当.Text, 0)
 
-        setXmlTextData(Tag_カルタヘナ_詳述(1), tb_カルタヘナ_詳述.Text, 0)
+        setXmlTextData(Tag_カルタヘナ_詳述(KEY_XPATH), tb_カルタヘナ_詳述.Text, 0)
 
-        setXmlTextData(Tag_生物由来_該当(1), cb_生物由来_該当.Text, 0)
+        setXmlTextData(Tag_生物由来_該当(KEY_XPATH), cb_生物由来_該当.Text, 0)
 
-        setXmlTextData(Tag_コンパニオン_該当(1), cb_コンパニオン_該当.Text, 0)
+        setXmlTextData(Tag_コンパニオン_該当(KEY_XPATH), cb_コンパニオン_該当.Text, 0)
 
-        setXmlTextData(Tag_コンビ_該当(1), cb_コンビ_該当.Text, 0)
+        setXmlTextData(Tag_コンビ_該当(KEY_XPATH), cb_コンビ_該当.Text, 0)
 
-        setXmlTextData(Tag_主たる被験薬_その他(1), tb_主たる被験薬_その他.Text, 0)
+        setXmlTextData(Tag_主たる被験薬_その他(KEY_XPATH), tb_主たる被験薬_その他.Text, 0)
 
-        setXmlTextData(Tag_臨床試験_該当(1), cb_臨床試験_該当.Text, 0)
+        setXmlTextData(Tag_臨床試験_該当(KEY_XPATH), cb_臨床試験_該当.Text, 0)
 
-        setXmlTextData(Tag_国際共同治験_該当(1), cb_国際共同治験_該当.Text, 0)
+        setXmlTextData(Tag_国際共同治験_該当(KEY_XPATH), cb_国際共同治験_該当.Text, 0)
 
-        setXmlTextData(Tag_国際共同治験_内容(1), tb_国際共同治験_内容.Text, 0)
+        setXmlTextData(Tag_国際共同治験_内容(KEY_XPATH), tb_国際共同治験_内容.Text, 0)
 
-        setXmlTextData(Tag_ゲノム_該当(1), cb_ゲノム_該当.Text, 0)
+        setXmlTextData(Tag_ゲノム_該当(KEY_XPATH), cb_ゲノム_該当.Text, 0)
 
-        setXmlTextData(Tag_マイクロ_該当(1), cb_マイクロ_該当.Text, 0)
+        setXmlTextData(Tag_マイクロ_該当(KEY_XPATH), cb_マイクロ_該当.Text, 0)
 
-        setXmlTextData(Tag_併用機械器具_該当(1), cb_併用機械器具_該当.Text, 0)
+        setXmlTextData(Tag_併用機械器具_該当(KEY_XPATH), cb_併用機械器具_該当.Text, 0)
 
-        setXmlTextData(Tag_当該届出_その他(1), tb_当該届出_その他.Text, 0)
+        setXmlTextData(Tag_当該届出_その他(KEY_XPATH), tb_当該届出_その他.Text, 0)
 
-        setXmlTextData(Tag_届出書添付資料_備考(1), tb_備考.Text, 0)
+        setXmlTextData(Tag_届出書添付資料_備考(KEY_XPATH), tb_備考.Text, 0)
 
         ' Persisting happens once, after every field has been written into XML_DATA.
         saveClinXML()

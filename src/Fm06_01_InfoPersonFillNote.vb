@@ -128,9 +128,7 @@ Public Class Fm06_01_InfoPersonFillNote
     Private Sub iniInputForm()
 
         With Me.tb_順序番号
-            ' Element 4 of each TagInfo entry is used as the input length limit, and element 1 as
-            ' the node path.
-            .MaxLength = TagInfo.Tag_治験届出者に関する情報_順序番号(4)
+            .MaxLength = TagInfo.Tag_治験届出者に関する情報_順序番号(TagInfo.KEY_LIMIT)
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
         End With
 
@@ -140,20 +138,20 @@ Public Class Fm06_01_InfoPersonFillNote
             .Items.Add("治験国内管理人")
         End With
 
-        Me.tb_届出者の名称.MaxLength = TagInfo.Tag_治験届出者に関する情報_届出者の名称(4)
-        Me.tb_代表者の氏名.MaxLength = TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(4)
-        Me.tb_所在地1.MaxLength = TagInfo.Tag_治験届出者に関する情報_所在地１(4)
-        Me.tb_所在地2.MaxLength = TagInfo.Tag_治験届出者に関する情報_所在地２(4)
+        Me.tb_届出者の名称.MaxLength = TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_LIMIT)
+        Me.tb_代表者の氏名.MaxLength = TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_LIMIT)
+        Me.tb_所在地1.MaxLength = TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_LIMIT)
+        Me.tb_所在地2.MaxLength = TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_LIMIT)
 
         With Me.tb_業者コード
-            .MaxLength = TagInfo.Tag_治験届出者に関する情報_業者コード(4)
+            .MaxLength = TagInfo.Tag_治験届出者に関する情報_業者コード(TagInfo.KEY_LIMIT)
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
         End With
 
-        Me.tb_担当者の氏名.MaxLength = TagInfo.Tag_治験届出者に関する情報_担当者の氏名(4)
-        Me.tb_担当者の所属.MaxLength = TagInfo.Tag_治験届出者に関する情報_担当者の所属(4)
-        Me.tb_電話番号.MaxLength = TagInfo.Tag_治験届出者に関する情報_電話番号(4)
-        Me.tb_FAX番号.MaxLength = TagInfo.Tag_治験届出者に関する情報_ＦＡＸ番号(4)
+        Me.tb_担当者の氏名.MaxLength = TagInfo.Tag_治験届出者に関する情報_担当者の氏名(TagInfo.KEY_LIMIT)
+        Me.tb_担当者の所属.MaxLength = TagInfo.Tag_治験届出者に関する情報_担当者の所属(TagInfo.KEY_LIMIT)
+        Me.tb_電話番号.MaxLength = TagInfo.Tag_治験届出者に関する情報_電話番号(TagInfo.KEY_LIMIT)
+        Me.tb_FAX番号.MaxLength = TagInfo.Tag_治験届出者に関する情報_ＦＡＸ番号(TagInfo.KEY_LIMIT)
 
     End Sub
 
@@ -182,17 +180,17 @@ Public Class Fm06_01_InfoPersonFillNote
             With Me.xElement
                 ' Each text node is appended to the empty element loaded from the template. This
                 ' runs once per form, because the form closes right after saving.
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_順序番号(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_順序番号.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_治験届出者の種別(1)).AppendChild(Me.xDocument.CreateTextNode(Me.cb_治験届出者の種別.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_届出者の名称(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_届出者の名称.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_代表者の氏名.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_所在地１(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_所在地1.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_所在地２(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_所在地2.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_業者コード(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_業者コード.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_担当者の氏名(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_担当者の氏名.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_担当者の所属(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_担当者の所属.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_電話番号(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_電話番号.Text))
-                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_ＦＡＸ番号(1)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_FAX番号.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_順序番号(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_順序番号.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_治験届出者の種別(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.cb_治験届出者の種別.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_届出者の名称.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_代表者の氏名.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_所在地1.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_所在地2.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_業者コード(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_業者コード.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_担当者の氏名(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_担当者の氏名.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_担当者の所属(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_担当者の所属.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_電話番号(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_電話番号.Text))
+                .SelectSingleNode(TagInfo.Tag_治験届出者に関する情報_ＦＡＸ番号(TagInfo.KEY_XPATH)).AppendChild(Me.xDocument.CreateTextNode(Me.tb_FAX番号.Text))
             End With
 
             '結果をインポート
@@ -208,17 +206,17 @@ Public Class Fm06_01_InfoPersonFillNote
         Else
 
             '既存データの修正
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_順序番号(1), Me.tb_順序番号.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_治験届出者の種別(1), Me.cb_治験届出者の種別.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の名称(1), Me.tb_届出者の名称.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(1), Me.tb_代表者の氏名.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地１(1), Me.tb_所在地1.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地２(1), Me.tb_所在地2.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_業者コード(1), Me.tb_業者コード.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_担当者の氏名(1), Me.tb_担当者の氏名.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_担当者の所属(1), Me.tb_担当者の所属.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_電話番号(1), Me.tb_電話番号.Text, Me.ROW_INDEX)
-            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_ＦＡＸ番号(1), Me.tb_FAX番号.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_順序番号(TagInfo.KEY_XPATH), Me.tb_順序番号.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_治験届出者の種別(TagInfo.KEY_XPATH), Me.cb_治験届出者の種別.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_XPATH), Me.tb_届出者の名称.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_XPATH), Me.tb_代表者の氏名.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_XPATH), Me.tb_所在地1.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_XPATH), Me.tb_所在地2.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_業者コード(TagInfo.KEY_XPATH), Me.tb_業者コード.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_担当者の氏名(TagInfo.KEY_XPATH), Me.tb_担当者の氏名.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_担当者の所属(TagInfo.KEY_XPATH), Me.tb_担当者の所属.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_電話番号(TagInfo.KEY_XPATH), Me.tb_電話番号.Text, Me.ROW_INDEX)
+            setXmlTextData(TagInfo.Tag_治験届出者に関する情報_ＦＡＸ番号(TagInfo.KEY_XPATH), Me.tb_FAX番号.Text, Me.ROW_INDEX)
 
         End If
 
@@ -271,13 +269,13 @@ Public Class Fm06_01_InfoPersonFillNote
         If rtn = Windows.Forms.DialogResult.Yes Then
             ' The contact fields are not listed because they sit under INFOPERSONASSIGNNOTE, which
             ' is removed as a whole below.
-            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_順序番号(1), Me.ROW_INDEX)
-            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_治験届出者の種別(1), Me.ROW_INDEX)
-            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_届出者の名称(1), Me.ROW_INDEX)
-            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(1), Me.ROW_INDEX)
-            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_所在地１(1), Me.ROW_INDEX)
-            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_所在地２(1), Me.ROW_INDEX)
-            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_業者コード(1), Me.ROW_INDEX)
+            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_順序番号(TagInfo.KEY_XPATH), Me.ROW_INDEX)
+            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_治験届出者の種別(TagInfo.KEY_XPATH), Me.ROW_INDEX)
+            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_XPATH), Me.ROW_INDEX)
+            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_XPATH), Me.ROW_INDEX)
+            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_XPATH), Me.ROW_INDEX)
+            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_XPATH), Me.ROW_INDEX)
+            delXmlTextLoop(TagInfo.Tag_治験届出者に関する情報_業者コード(TagInfo.KEY_XPATH), Me.ROW_INDEX)
 
             '下位の情報も削除
             delXmlTextLoop("//CLINTRIALPLANNOTE/INFONOTE/INFOPERSONFILLNOTE/INFOPERSONASSIGNNOTE", Me.ROW_INDEX)

@@ -157,8 +157,7 @@ Public Class Fm06_99_LoopInputForm
 
                     ' TagInfoからタグ情報を取得する
                     For Each loopTagInfo As String() In loopTagList
-                        If (loopTagInfo(2) = child.Name) Then
-                            ' Index 2 is the element name, 3 the input kind, 4 the maximum length.
+                        If (loopTagInfo(TagInfo.KEY_TAG) = child.Name) Then
                             ' When several entries match, the last one wins. loopTagData is
                             ' declared outside the loop, so a child with no match reuses the
                             ' previous child's entry, or is Nothing for the first child.
@@ -167,7 +166,7 @@ Public Class Fm06_99_LoopInputForm
                     Next
 
                     ' XMLコントロールの作成
-                    Select Case (loopTagData(3))
+                    Select Case (loopTagData(TagInfo.KEY_TYPE))
                         Case ("None"), ("Num")
                             Dim newTextBox As New TextBox
                             With newTextBox
@@ -180,8 +179,8 @@ Public Class Fm06_99_LoopInputForm
                                 .Multiline = tb_順序番号.Multiline
                                 .Location() = New Point(tb_順序番号.Location.X, tb_順序番号.Location.Y + tate)
                                 ' CInt throws if the tag entry's length is not numeric.
-                                .MaxLength = CInt(loopTagData(4))
-                                If loopTagData(3) = "Num" Then
+                                .MaxLength = CInt(loopTagData(TagInfo.KEY_LIMIT))
+                                If loopTagData(TagInfo.KEY_TYPE) = "Num" Then
                                     AddHandler .KeyPress, AddressOf common.InputOnlyNumber    ' 数値のみ入力可能
                                 End If
                             End With
@@ -195,7 +194,7 @@ Public Class Fm06_99_LoopInputForm
                                 .Size = tb_順序番号.Size
                                 .Anchor = tb_順序番号.Anchor
                                 .Location() = New Point(tb_順序番号.Location.X, tb_順序番号.Location.Y + tate)
-                                .MaxLength = CInt(loopTagData(4))
+                                .MaxLength = CInt(loopTagData(TagInfo.KEY_LIMIT))
                                 .DropDownStyle = ComboBoxStyle.DropDown
                                 For Each value As String In TagInfo.Tag_ComboData(child.Name)
                                     .Items.Add(value)

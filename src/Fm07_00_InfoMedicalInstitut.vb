@@ -31,9 +31,9 @@ Public Class Fm07_00_InfoMedicalInstitut
 
         ' 脚注取得
         With tb_脚注
-            .Text = getXmlTextData(Tag_脚注(1))
+            .Text = getXmlTextData(Tag_脚注(KEY_XPATH))
             ' CInt throws if the length entry is not numeric.
-            .MaxLength = CInt(Tag_脚注(4))
+            .MaxLength = CInt(Tag_脚注(KEY_LIMIT))
         End With
 
 
@@ -41,14 +41,13 @@ Public Class Fm07_00_InfoMedicalInstitut
 
     Private Sub loadInfoEachMedicalInstitut()
 
-        ' Index 0 of each tag array gives the column name and index 1 gives the XPath.
         Dim keiLangs As List(Of String) = New List(Of String)()
-        keiLangs.Add(Tag_実施医療機関ごとの事項_順序番号(0))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_実施医療機関の名称(0))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_実施診療科(0))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_所在地１(0))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_所在地２(0))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_電話番号(0))
+        keiLangs.Add(Tag_実施医療機関ごとの事項_順序番号(KEY_LABEL))
+        keiLangs.Add(Tag_実施医療機関ごとの事項_実施医療機関の名称(KEY_LABEL))
+        keiLangs.Add(Tag_実施医療機関ごとの事項_実施診療科(KEY_LABEL))
+        keiLangs.Add(Tag_実施医療機関ごとの事項_所在地１(KEY_LABEL))
+        keiLangs.Add(Tag_実施医療機関ごとの事項_所在地２(KEY_LABEL))
+        keiLangs.Add(Tag_実施医療機関ごとの事項_電話番号(KEY_LABEL))
 
         Dim dt As DataTable = New DataTable()
         ' This is set before binding so the DataTable does not add its own columns beside the
@@ -69,12 +68,12 @@ Public Class Fm07_00_InfoMedicalInstitut
         Dim XnlsSiteAddBuild As XmlNodeList
         Dim XnlsTEL As XmlNodeList
 
-        XnlsSiteJunban = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_順序番号(1))
-        XnlsMedicalInstitutNm = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_実施医療機関の名称(1))
-        XnlsSiteDept = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_実施診療科(1))
-        XnlsSitePrefCity = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_所在地１(1))
-        XnlsSiteAddBuild = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_所在地２(1))
-        XnlsTEL = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_電話番号(1))
+        XnlsSiteJunban = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_順序番号(KEY_XPATH))
+        XnlsMedicalInstitutNm = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_実施医療機関の名称(KEY_XPATH))
+        XnlsSiteDept = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_実施診療科(KEY_XPATH))
+        XnlsSitePrefCity = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_所在地１(KEY_XPATH))
+        XnlsSiteAddBuild = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_所在地２(KEY_XPATH))
+        XnlsTEL = XML_DATA.SelectNodes(Tag_実施医療機関ごとの事項_電話番号(KEY_XPATH))
 
         ' Rows pair the node lists by position, so each list must hold at least as many nodes as
         ' the 順序番号 list, in the same site order.
@@ -198,7 +197,7 @@ Public Class Fm07_00_InfoMedicalInstitut
     Private Sub btn_Save_Click(sender As Object, e As EventArgs) Handles btn_Save.Click
 
         ' 脚注保存
-        setXmlTextData(Tag_脚注(1), tb_脚注.Text, 0)
+        setXmlTextData(Tag_脚注(KEY_XPATH), tb_脚注.Text, 0)
         ' ローカルファイル書き込み
         saveClinXML()
 

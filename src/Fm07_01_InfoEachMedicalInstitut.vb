@@ -55,51 +55,51 @@ Public Class Fm07_01_InfoEachMedicalInstitut
         With Me.tb_順序番号
             ' Index (1) of each TagInfo entry is used as an XPath. The site index then picks the
             ' Nth match, which assumes each site has one of each element in document order.
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_順序番号(1))(iRowIndex))
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_順序番号(TagInfo.KEY_XPATH))(iRowIndex))
             ' This overrides the designer's MaxLength of 2 with the value from TagInfo index (4).
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_順序番号(4)
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_順序番号(TagInfo.KEY_LIMIT)
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber
         End With
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INSTITUTE_NAME
         With Me.tb_実施医療機関の名称
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(1))(iRowIndex))
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(4)
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(TagInfo.KEY_XPATH))(iRowIndex))
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(TagInfo.KEY_LIMIT)
         End With
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/DEPARTMENTOFINSTITUTE
         With Me.tb_実施診療科
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施診療科(1))(iRowIndex))
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_実施診療科(4)
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施診療科(TagInfo.KEY_XPATH))(iRowIndex))
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_実施診療科(TagInfo.KEY_LIMIT)
         End With
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INSTITUTE_ADDRESS1
         With Me.tb_所在地1
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_所在地１(1))(iRowIndex))
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_所在地１(4)
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_所在地１(TagInfo.KEY_XPATH))(iRowIndex))
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_所在地１(TagInfo.KEY_LIMIT)
         End With
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INSTITUTE_ADDRESS2
         With Me.tb_所在地2
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_所在地２(1))(iRowIndex))
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_所在地２(4)
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_所在地２(TagInfo.KEY_XPATH))(iRowIndex))
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_所在地２(TagInfo.KEY_LIMIT)
         End With
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INSTITUTE_TELNUM
         With Me.tb_電話番号
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_電話番号(1))(iRowIndex))
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_電話番号(4)
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_電話番号(TagInfo.KEY_XPATH))(iRowIndex))
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_電話番号(TagInfo.KEY_LIMIT)
         End With
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/PLANNUMSUBJMEDICALINSTUTUT
         With Me.tb_実施医療機関予定被験者数
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(1))(iRowIndex))
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(TagInfo.KEY_XPATH))(iRowIndex))
             ' This replaces the designer's MaxLength of 2 as well.
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(4)
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(TagInfo.KEY_LIMIT)
         End With
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/NUMSUBJENROLLINSTITUTION
         With Me.tb_実施医療機関被験者数
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(1))(iRowIndex))
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(4)
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(TagInfo.KEY_XPATH))(iRowIndex))
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(TagInfo.KEY_LIMIT)
         End With
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/OTHERS
         With Me.tb_その他
-            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_その他(1))(iRowIndex))
-            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_その他(4)
+            .Text = ClinXml.getXmlTextData(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_その他(TagInfo.KEY_XPATH))(iRowIndex))
+            .MaxLength = TagInfo.Tag_実施医療機関ごとの事項_その他(TagInfo.KEY_LIMIT)
         End With
 
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOINVESTIGATOR
@@ -150,15 +150,15 @@ Public Class Fm07_01_InfoEachMedicalInstitut
 
         '編集中の値をXMLに書き込み
         '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/SERIALNO1
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_順序番号(1), Me.tb_順序番号.Text, iRowIndex)
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(1), Me.tb_実施医療機関の名称.Text, iRowIndex)
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施診療科(1), Me.tb_実施診療科.Text, iRowIndex)
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_所在地１(1), Me.tb_所在地1.Text, iRowIndex)
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_所在地２(1), Me.tb_所在地2.Text, iRowIndex)
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_電話番号(1), Me.tb_電話番号.Text, iRowIndex)
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(1), Me.tb_実施医療機関予定被験者数.Text, iRowIndex)
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(1), Me.tb_実施医療機関被験者数.Text, iRowIndex)
-        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_その他(1), Me.tb_その他.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_順序番号(TagInfo.KEY_XPATH), Me.tb_順序番号.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(TagInfo.KEY_XPATH), Me.tb_実施医療機関の名称.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施診療科(TagInfo.KEY_XPATH), Me.tb_実施診療科.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_所在地１(TagInfo.KEY_XPATH), Me.tb_所在地1.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_所在地２(TagInfo.KEY_XPATH), Me.tb_所在地2.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_電話番号(TagInfo.KEY_XPATH), Me.tb_電話番号.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(TagInfo.KEY_XPATH), Me.tb_実施医療機関予定被験者数.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(TagInfo.KEY_XPATH), Me.tb_実施医療機関被験者数.Text, iRowIndex)
+        ClinXml.setXmlTextData(TagInfo.Tag_実施医療機関ごとの事項_その他(TagInfo.KEY_XPATH), Me.tb_その他.Text, iRowIndex)
 
         ' This runs after all nine fields are written, so the save covers every edit.
         ClinXml.saveClinXML()
@@ -220,17 +220,17 @@ Public Class Fm07_01_InfoEachMedicalInstitut
             ' Every child path below is removed at this same site index.
             Dim iRowIndex As Integer = Me.Tag
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/SERIALNO1
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_順序番号(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_順序番号(TagInfo.KEY_XPATH), iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INSTITUTE_NAME
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関の名称(TagInfo.KEY_XPATH), iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/DEPARTMENTOFINSTITUTE
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_実施診療科(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_実施診療科(TagInfo.KEY_XPATH), iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INSTITUTE_ADDRESS1
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_所在地１(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_所在地１(TagInfo.KEY_XPATH), iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INSTITUTE_ADDRESS2
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_所在地２(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_所在地２(TagInfo.KEY_XPATH), iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INSTITUTE_TELNUM
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_電話番号(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_電話番号(TagInfo.KEY_XPATH), iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOINVESTIGATOR
             ClinXml.delXmlTextLoop("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOINVESTIGATOR", iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOSUBINVESTIGATOR
@@ -238,15 +238,15 @@ Public Class Fm07_01_InfoEachMedicalInstitut
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOQUANTITIESINVESTPRODUCT
             ClinXml.delXmlTextLoop("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOQUANTITIESINVESTPRODUCT", iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/PLANNUMSUBJMEDICALINSTUTUT
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(TagInfo.KEY_XPATH), iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/NUMSUBJENROLLINSTITUTION
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関被験者数(TagInfo.KEY_XPATH), iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOSMOINMEDINST
             ClinXml.delXmlTextLoop("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOSMOINMEDINST", iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOIRB
             ClinXml.delXmlTextLoop("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOIRB", iRowIndex)
             '//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/OTHERS
-            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_その他(1), iRowIndex)
+            ClinXml.delXmlTextLoop(TagInfo.Tag_実施医療機関ごとの事項_その他(TagInfo.KEY_XPATH), iRowIndex)
 
             ' Disable Save so that the close caused by the next line skips the unsaved-changes
             ' prompt.

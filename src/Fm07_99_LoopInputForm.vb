@@ -95,16 +95,15 @@ Public Class Fm07_99_LoopInputForm
 
 
                         Dim myTagInfo() As String
-                        ' Every field element needs an entry in Tag_LoopList. Index 2 is the
-                        ' element name, 3 the control kind and 4 the max length. The last matching
+                        ' Every field element needs an entry in Tag_LoopList. The last matching
                         ' entry wins.
                         For Each strInfo() As String In myTagList
-                            If strInfo(2) = xChild.Name Then
+                            If strInfo(KEY_TAG) = xChild.Name Then
                                 myTagInfo = strInfo
                             End If
                         Next
 
-                        Select Case myTagInfo(3)
+                        Select Case myTagInfo(KEY_TYPE)
                             Case "None", "Num"
                                 Dim myTbx As New TextBox
                                 With myTbx
@@ -116,9 +115,9 @@ Public Class Fm07_99_LoopInputForm
                                     .TextAlign = tb_順序番号.TextAlign
                                     .Multiline = tb_順序番号.Multiline
                                     .Location = New Point(tb_順序番号.Location.X, tb_順序番号.Location.Y + yPos)
-                                    .MaxLength = CInt(myTagInfo(4))
+                                    .MaxLength = CInt(myTagInfo(KEY_LIMIT))
 
-                                    If myTagInfo(3) = "Num" Then
+                                    If myTagInfo(KEY_TYPE) = "Num" Then
                                         AddHandler .KeyPress, AddressOf InputOnlyNumber
                                     End If
                                 End With
@@ -155,13 +154,13 @@ Public Class Fm07_99_LoopInputForm
                                     .Size = tb_順序番号.Size
                                     .Anchor = tb_順序番号.Anchor
                                     .Location = New Point(tb_順序番号.Location.X, tb_順序番号.Location.Y + yPos)
-                                    .MaxLength = CInt(myTagInfo(4))
+                                    .MaxLength = CInt(myTagInfo(KEY_LIMIT))
 
                                     ' "Combo" allows only listed items, while "ComboInput" also
                                     ' accepts free text.
-                                    If myTagInfo(3) = "Combo" Then
+                                    If myTagInfo(KEY_TYPE) = "Combo" Then
                                         .DropDownStyle = ComboBoxStyle.DropDownList
-                                    ElseIf myTagInfo(3) = "ComboInput" Then
+                                    ElseIf myTagInfo(KEY_TYPE) = "ComboInput" Then
                                         .DropDownStyle = ComboBoxStyle.DropDown
                                     End If
 

@@ -10,8 +10,8 @@ Public Class Fm09_DevelopAbort
         Panel1.Height = Me.Height - 80
 
         With tb_治験成分記号
-            .Text = getXmlTextData(Tag_治験成分記号(1))
-            .MaxLength = Tag_治験成分記号(4)
+            .Text = getXmlTextData(Tag_治験成分記号(KEY_XPATH))
+            .MaxLength = Tag_治験成分記号(KEY_LIMIT)
         End With
 
         With cb_治験の種類
@@ -19,7 +19,7 @@ Public Class Fm09_DevelopAbort
             .Items.Add("2")
             ' An empty or unknown stored value falls back to index 0, so saving writes "1" in its
             ' place.
-            Select Case getXmlTextData(Tag_治験の種類(1))
+            Select Case getXmlTextData(Tag_治験の種類(KEY_XPATH))
                 Case "1"
                     .SelectedIndex = 0
                 Case "2"
@@ -30,20 +30,20 @@ Public Class Fm09_DevelopAbort
         End With
 
         With tb_初回届出受付番号
-            .Text = getXmlTextData(Tag_初回届出受付番号(1))
-            .MaxLength = Tag_初回届出受付番号(4)
+            .Text = getXmlTextData(Tag_初回届出受付番号(KEY_XPATH))
+            .MaxLength = Tag_初回届出受付番号(KEY_LIMIT)
         End With
 
         With tb_初回届出年月日
-            .Text = getXmlTextData(Tag_初回届出年月日(1))
-            .MaxLength = Tag_初回届出年月日(4)
+            .Text = getXmlTextData(Tag_初回届出年月日(KEY_XPATH))
+            .MaxLength = Tag_初回届出年月日(KEY_LIMIT)
             AddHandler .KeyPress, AddressOf InputOnlyNumber
         End With
 
         '届出年月日
         With tb_届出年月日
-            .Text = getXmlTextData(Tag_届出年月日(1))
-            .MaxLength = Tag_届出年月日(4)
+            .Text = getXmlTextData(Tag_届出年月日(KEY_XPATH))
+            .MaxLength = Tag_届出年月日(KEY_LIMIT)
             AddHandler .KeyPress, AddressOf InputOnlyNumber
         End With
 
@@ -52,8 +52,8 @@ Public Class Fm09_DevelopAbort
             .Items.Add("開発中止届")
             ' This combo is editable, so Text may keep a stored value that is not in the list;
             ' MaxLength limits typed input.
-            .Text = getXmlTextData(Tag_届出分類(1))
-            .MaxLength = Tag_届出分類(4)
+            .Text = getXmlTextData(Tag_届出分類(KEY_XPATH))
+            .MaxLength = Tag_届出分類(KEY_LIMIT)
         End With
 
         With cb_届出区分
@@ -63,7 +63,7 @@ Public Class Fm09_DevelopAbort
             .Items.Add("3")
             ' An empty or unknown stored value selects the blank entry, so saving writes an empty
             ' string.
-            Select Case getXmlTextData(Tag_届出区分(1))
+            Select Case getXmlTextData(Tag_届出区分(KEY_XPATH))
                 Case "1"
                     .SelectedIndex = 1
                 Case "2"
@@ -76,22 +76,22 @@ Public Class Fm09_DevelopAbort
         End With
 
         With tb_中止日年月日
-            .Text = getXmlTextData(Tag_中止日年月日(1))
-            .MaxLength = Tag_中止日年月日(4)
+            .Text = getXmlTextData(Tag_中止日年月日(KEY_XPATH))
+            .MaxLength = Tag_中止日年月日(KEY_LIMIT)
             AddHandler .KeyPress, AddressOf InputOnlyNumber
         End With
 
         With tb_中止理由
-            .Text = getXmlTextData(Tag_中止理由(1))
-            .MaxLength = Tag_中止理由(4)
+            .Text = getXmlTextData(Tag_中止理由(KEY_XPATH))
+            .MaxLength = Tag_中止理由(KEY_LIMIT)
 
         End With
 
         loadLoopInfo("//CLINTRIALPLANNOTE/INFONOTE/REMARKS", dgv_備考, Me.btn_Add_Remarks)
         loadLoopInfo("//CLINTRIALPLANNOTE/INFONOTE/DOCATTACHEDNOTE/INFONAMEDOCUMENTS", dgv_資料名情報, Me.btn_Add_InfoNameDocuments)
         With tb_備考
-            .Text = getXmlTextData(Tag_届出書添付資料_備考(1))
-            .MaxLength = Tag_届出書添付資料_備考(4)
+            .Text = getXmlTextData(Tag_届出書添付資料_備考(KEY_XPATH))
+            .MaxLength = Tag_届出書添付資料_備考(KEY_LIMIT)
         End With
 
         loadLoopInfo("//CLINTRIALPLANNOTE/INFONOTE/INFOPERSONFILLNOTE", dgv_治験届出者に関する情報, Me.btn_Add_InfoPersonFillNote)
@@ -100,16 +100,16 @@ Public Class Fm09_DevelopAbort
 
     Private Sub btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Save.Click
         ' The third argument is 0 for every field on this form.
-        setXmlTextData(Tag_治験成分記号(1), Me.tb_治験成分記号.Text, 0)
-        setXmlTextData(Tag_治験の種類(1), Me.cb_治験の種類.Text, 0)
-        setXmlTextData(Tag_初回届出受付番号(1), Me.tb_初回届出受付番号.Text, 0)
-        setXmlTextData(Tag_初回届出年月日(1), Me.tb_初回届出年月日.Text, 0)
-        setXmlTextData(Tag_届出年月日(1), Me.tb_届出年月日.Text, 0)
-        setXmlTextData(Tag_届出分類(1), Me.cb_届出分類.Text, 0)
-        setXmlTextData(Tag_届出区分(1), Me.cb_届出区分.Text, 0)
-        setXmlTextData(Tag_中止日年月日(1), Me.tb_中止日年月日.Text, 0)
-        setXmlTextData(Tag_中止理由(1), Me.tb_中止理由.Text, 0)
-        setXmlTextData(Tag_届出書添付資料_備考(1), Me.tb_備考.Text, 0)
+        setXmlTextData(Tag_治験成分記号(KEY_XPATH), Me.tb_治験成分記号.Text, 0)
+        setXmlTextData(Tag_治験の種類(KEY_XPATH), Me.cb_治験の種類.Text, 0)
+        setXmlTextData(Tag_初回届出受付番号(KEY_XPATH), Me.tb_初回届出受付番号.Text, 0)
+        setXmlTextData(Tag_初回届出年月日(KEY_XPATH), Me.tb_初回届出年月日.Text, 0)
+        setXmlTextData(Tag_届出年月日(KEY_XPATH), Me.tb_届出年月日.Text, 0)
+        setXmlTextData(Tag_届出分類(KEY_XPATH), Me.cb_届出分類.Text, 0)
+        setXmlTextData(Tag_届出区分(KEY_XPATH), Me.cb_届出区分.Text, 0)
+        setXmlTextData(Tag_中止日年月日(KEY_XPATH), Me.tb_中止日年月日.Text, 0)
+        setXmlTextData(Tag_中止理由(KEY_XPATH), Me.tb_中止理由.Text, 0)
+        setXmlTextData(Tag_届出書添付資料_備考(KEY_XPATH), Me.tb_備考.Text, 0)
 
         saveClinXML()
 

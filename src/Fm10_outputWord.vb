@@ -61,8 +61,8 @@ Public Class Fm10_outputWord
             Dim saveWordPath As String
             Dim htmlData As String = String.Empty
 
-            htmlData &= TagInfo.Tag_届出年月日(0) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_届出年月日(1))
+            htmlData &= TagInfo.Tag_届出年月日(TagInfo.KEY_LABEL) & vbTab
+            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_届出年月日(TagInfo.KEY_XPATH))
             htmlData &= vbCrLf
 
             Select Case docType
@@ -72,20 +72,20 @@ Public Class Fm10_outputWord
                     htmlData &= "厚生労働省医薬・生活衛生局医薬品審査管理課長　殿" & vbCrLf
             End Select
 
-            htmlData &= TagInfo.Tag_治験届出者に関する情報_届出者の名称(0) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の名称(1))
+            htmlData &= TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_LABEL) & vbTab
+            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_XPATH))
             htmlData &= vbCrLf
 
-            htmlData &= TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(0) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(1))
+            htmlData &= TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_LABEL) & vbTab
+            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_XPATH))
             htmlData &= vbCrLf
 
-            htmlData &= TagInfo.Tag_治験届出者に関する情報_所在地１(0) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地１(1))
+            htmlData &= TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_LABEL) & vbTab
+            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_XPATH))
             htmlData &= vbCrLf
 
-            htmlData &= TagInfo.Tag_治験届出者に関する情報_所在地２(0) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地２(1))
+            htmlData &= TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_LABEL) & vbTab
+            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_XPATH))
             htmlData &= vbCrLf
             htmlData &= vbCrLf
             htmlData &= vbCrLf

@@ -140,15 +140,15 @@ Public Class Fm11_99_LoopInputForm
                         End If
 
                         ' If several entries match, the last one wins. If none matches, data stays
-                        ' Nothing and data(3) fails. Index 2 is the tag name, 3 the input kind and
-                        ' 4 the maximum length, which must be numeric for CInt.
+                        ' Nothing and data(TagInfo.KEY_TYPE) fails. The maximum length must be
+                        ' numeric for CInt.
                         For Each iData As String() In dataList
-                            If (iData(2) = iNode.Name) Then
+                            If (iData(TagInfo.KEY_TAG) = iNode.Name) Then
                                 data = iData
                             End If
                         Next
 
-                        Select Case data(3)
+                        Select Case data(TagInfo.KEY_TYPE)
                             Case "None", "Num"
                                 Dim newTbx As New TextBox
                                 With newTbx
@@ -160,9 +160,9 @@ Public Class Fm11_99_LoopInputForm
                                     .TextAlign = tb_順序番号.TextAlign
                                     .Multiline = tb_順序番号.Multiline
                                     .Location = New Point(tb_順序番号.Location.X, tb_順序番号.Location.Y + posY)
-                                    .MaxLength = CInt(data(4))
+                                    .MaxLength = CInt(data(TagInfo.KEY_LIMIT))
 
-                                    If (data(3) = "Num") Then
+                                    If (data(TagInfo.KEY_TYPE) = "Num") Then
                                         AddHandler .KeyPress, AddressOf common.InputOnlyNumber
                                     End If
                                 End With
@@ -176,11 +176,11 @@ Public Class Fm11_99_LoopInputForm
                                     .Size = tb_順序番号.Size
                                     .Anchor = tb_順序番号.Anchor
                                     .Location = New Point(tb_順序番号.Location.X, tb_順序番号.Location.Y + posY)
-                                    .MaxLength = CInt(data(4))
+                                    .MaxLength = CInt(data(TagInfo.KEY_LIMIT))
 
-                                    If (data(3) = "Combo") Then
+                                    If (data(TagInfo.KEY_TYPE) = "Combo") Then
                                         .DropDownStyle = ComboBoxStyle.DropDownList
-                                    ElseIf (data(3) = "ComboInput") Then
+                                    ElseIf (data(TagInfo.KEY_TYPE) = "ComboInput") Then
                                         .DropDownStyle = ComboBoxStyle.DropDown
                                     End If
 

@@ -25,12 +25,12 @@ Public Class Fm12_00_InfoCombination
         Dim TagList As List(Of String) = New List(Of String)
         ' Element (0) serves as the DataTable column name and element (1) as the XPath for
         ' SelectNodes.
-        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_順序番号(0))
-        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_製品の別(0))
-        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_記号(0))
-        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_記号の種類(0))
-        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_薬などの区別(0))
-        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_承認(0))
+        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_順序番号(TagInfo.KEY_LABEL))
+        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_製品の別(TagInfo.KEY_LABEL))
+        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_記号(TagInfo.KEY_LABEL))
+        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_記号の種類(TagInfo.KEY_LABEL))
+        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_薬などの区別(TagInfo.KEY_LABEL))
+        TagList.Add(TagInfo.Tag_主たる被験薬以外の情報_承認(TagInfo.KEY_LABEL))
 
         Dim myDt As DataTable = New DataTable()
         ' Set before DataSource so that the grid keeps only the designer columns.
@@ -40,12 +40,12 @@ Public Class Fm12_00_InfoCombination
             myDt.Columns.Add(TagName, GetType(String))
         Next
 
-        Dim xml_順序番号 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_順序番号(1))
-        Dim xml_製品の別 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_製品の別(1))
-        Dim xml_記号 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_記号(1))
-        Dim xml_記号の種類 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_記号の種類(1))
-        Dim xml_薬などの区別 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_薬などの区別(1))
-        Dim xml_承認 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_承認(1))
+        Dim xml_順序番号 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_順序番号(TagInfo.KEY_XPATH))
+        Dim xml_製品の別 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_製品の別(TagInfo.KEY_XPATH))
+        Dim xml_記号 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_記号(TagInfo.KEY_XPATH))
+        Dim xml_記号の種類 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_記号の種類(TagInfo.KEY_XPATH))
+        Dim xml_薬などの区別 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_薬などの区別(TagInfo.KEY_XPATH))
+        Dim xml_承認 As XmlNodeList = XML_DATA.SelectNodes(TagInfo.Tag_主たる被験薬以外の情報_承認(TagInfo.KEY_XPATH))
 
         ' Rows are counted from the 順序番号 nodes, and the other five lists are read at the same
         ' index i, so the six lists must line up by position.

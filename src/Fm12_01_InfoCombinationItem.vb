@@ -44,10 +44,8 @@ Public Class Fm12_01_InfoCombinationItem
 
 
         With tb_順序番号
-            ' Index 1 of each Tag_ array is used as the node path and index 4 as the maximum input
-            ' length.
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_順序番号(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の情報_順序番号(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_順序番号(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の情報_順序番号(KEY_LIMIT)
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber   ' 数値チェック
         End With
         With cb_製品の別
@@ -58,7 +56,7 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("医療機器")
             .Items.Add("体外診断用医薬品")
             .Items.Add("再生医療等製品")
-            Dim pp As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_製品の別(1))(iRowIndex))
+            Dim pp As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_製品の別(KEY_XPATH))(iRowIndex))
             If pp = "医薬品" Then
                 .SelectedIndex = 1
             ElseIf pp = "医療機器" Then
@@ -75,8 +73,8 @@ Public Class Fm12_01_InfoCombinationItem
             End If
         End With
         With tb_記号
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_記号(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の情報_記号(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_記号(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の情報_記号(KEY_LIMIT)
         End With
         With cb_記号の種類
             .Items.Add("")
@@ -84,7 +82,7 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("治験識別記号")
             .Items.Add("一般的名称")
             .Items.Add("その他")
-            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_記号の種類(1))(iRowIndex))
+            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_記号の種類(KEY_XPATH))(iRowIndex))
             If k = "治験成分記号" Then
                 .SelectedIndex = 1
             ElseIf k = "治験識別記号" Then
@@ -98,8 +96,8 @@ Public Class Fm12_01_InfoCombinationItem
             End If
         End With
         With tb_記号の詳述
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_詳述(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の情報_詳述(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_詳述(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の情報_詳述(KEY_LIMIT)
         End With
         With cb_薬などの区別
             .Items.Add("")
@@ -108,7 +106,7 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("併用薬")
             .Items.Add("レスキュー薬")
             .Items.Add("その他")
-            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_薬などの区別(1))(iRowIndex))
+            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_薬などの区別(KEY_XPATH))(iRowIndex))
             If k = "被験薬" Then
                 .SelectedIndex = 1
             ElseIf k = "対照薬" Then
@@ -124,15 +122,15 @@ Public Class Fm12_01_InfoCombinationItem
             End If
         End With
         With tb_相当の別
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_相当の別(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の情報_相当の別(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_相当の別(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の情報_相当の別(KEY_LIMIT)
         End With
         With cb_承認
             .Items.Add("")
             .Items.Add("未承認")
             .Items.Add("適応外")
             .Items.Add("既承認")
-            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_承認(1))(iRowIndex))
+            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_承認(KEY_XPATH))(iRowIndex))
             If k = "未承認" Then
                 .SelectedIndex = 1
             ElseIf k = "適応外" Then
@@ -150,37 +148,37 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("新有効成分")
             .Items.Add("新投与経路")
             .Items.Add("新医療用配合剤")
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_30日(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_30日(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_30日(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_30日(KEY_LIMIT)
         End With
         With tb_成分及び分量
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_成分及び分量(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_成分及び分量(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_成分及び分量(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_成分及び分量(KEY_LIMIT)
         End With
         With tb_製造方法
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_製造方法(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_製造方法(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_製造方法(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_製造方法(KEY_LIMIT)
         End With
         With tb_予定される効能又は効果
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_予定される効能又は効果(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_予定される効能又は効果(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_予定される効能又は効果(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_予定される効能又は効果(KEY_LIMIT)
         End With
         With tb_薬効分類番号
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_薬効分類番号(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_薬効分類番号(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_薬効分類番号(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_薬効分類番号(KEY_LIMIT)
             AddHandler .KeyPress, AddressOf common.InputOnlyNumber   ' 数値チェック
         End With
         With tb_予定される用法及び用量
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_予定される用法及び用量(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_予定される用法及び用量(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_予定される用法及び用量(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_予定される用法及び用量(KEY_LIMIT)
         End With
         With tb_対象疾患
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_対象疾患(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_対象疾患(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_対象疾患(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_対象疾患(KEY_LIMIT)
         End With
         With tb_用法および容量
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_用法及び用量(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_用法及び用量(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_用法及び用量(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_用法及び用量(KEY_LIMIT)
         End With
         With cb_カルタヘナ_該当
             .Items.Add("")
@@ -188,7 +186,7 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("第一種")
             .Items.Add("第二種")
             .Items.Add("第一種及び第二種")
-            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_カルタヘナ_該当(1))(iRowIndex))
+            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_カルタヘナ_該当(KEY_XPATH))(iRowIndex))
             If k = "該当なし" Then
                 .SelectedIndex = 1
             ElseIf k = "第一種" Then
@@ -202,8 +200,8 @@ Public Class Fm12_01_InfoCombinationItem
             End If
         End With
         With tb_カルタヘナ_詳述
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_カルタヘナ_詳述(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_カルタヘナ_詳述(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_カルタヘナ_詳述(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_カルタヘナ_詳述(KEY_LIMIT)
         End With
         With cb_生物由来_該当
             .Items.Add("")
@@ -212,7 +210,7 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("生物由来製品（指定済み）")
             .Items.Add("特定生物由来製品（見込み）")
             .Items.Add("特定生物由来製品（指定済み）")
-            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_生物由来_該当(1))(iRowIndex))
+            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_生物由来_該当(KEY_XPATH))(iRowIndex))
             If k = "該当なし" Then
                 .SelectedIndex = 1
             ElseIf k = "生物由来製品（見込み）" Then
@@ -231,7 +229,7 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("")
             .Items.Add("該当なし")
             .Items.Add("該当あり")
-            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_コンパニオン_該当(1))(iRowIndex))
+            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_コンパニオン_該当(KEY_XPATH))(iRowIndex))
             If k = "該当なし" Then
                 .SelectedIndex = 1
             ElseIf k = "該当あり" Then
@@ -244,7 +242,7 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("")
             .Items.Add("該当なし")
             .Items.Add("該当あり")
-            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_コンビ_該当(1))(iRowIndex))
+            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_コンビ_該当(KEY_XPATH))(iRowIndex))
             If k = "該当なし" Then
                 .SelectedIndex = 1
             ElseIf k = "該当あり" Then
@@ -254,19 +252,19 @@ Public Class Fm12_01_InfoCombinationItem
             End If
         End With
         With tb_その他
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_その他(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_その他(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_その他(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_その他(KEY_LIMIT)
         End With
         With tb_その他備考
-            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_その他備考(1))(iRowIndex))
-            .MaxLength = Tag_主たる被験薬以外の届出事項_その他備考(4)
+            .Text = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_その他備考(KEY_XPATH))(iRowIndex))
+            .MaxLength = Tag_主たる被験薬以外の届出事項_その他備考(KEY_LIMIT)
         End With
         ' Only "有" is recognised. Any other stored value reads as blank and is written back as an
         ' empty string on save.
         With cb_副作用
             .Items.Add("")
             .Items.Add("有")
-            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_副作用の有無(1))(iRowIndex))
+            Dim k As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の届出事項_副作用の有無(KEY_XPATH))(iRowIndex))
             If k = "有" Then
                 .SelectedIndex = 1
             Else
@@ -326,43 +324,43 @@ Public Class Fm12_01_InfoCombinationItem
 
     Private Sub btn_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_Save.Click
         Dim tagNo As Integer = Me.Tag
-        setXmlTextData(Tag_主たる被験薬以外の情報_順序番号(1), tb_順序番号.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の情報_順序番号(KEY_XPATH), tb_順序番号.Text, tagNo)
         ' Combo boxes save their displayed Text, so the item strings themselves are the values
         ' written to the XML.
-        setXmlTextData(Tag_主たる被験薬以外の情報_製品の別(1), cb_製品の別.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の情報_製品の別(KEY_XPATH), cb_製品の別.Text, tagNo)
 
-        setXmlTextData(Tag_主たる被験薬以外の情報_記号(1), tb_記号.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の情報_記号の種類(1), cb_記号の種類.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の情報_詳述(1), tb_記号の詳述.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の情報_薬などの区別(1), cb_薬などの区別.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の情報_相当の別(1), tb_相当の別.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の情報_承認(1), cb_承認.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_30日(1), cb_30日調査対応被験薬区分.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の情報_記号(KEY_XPATH), tb_記号.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の情報_記号の種類(KEY_XPATH), cb_記号の種類.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の情報_詳述(KEY_XPATH), tb_記号の詳述.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の情報_薬などの区別(KEY_XPATH), cb_薬などの区別.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の情報_相当の別(KEY_XPATH), tb_相当の別.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の情報_承認(KEY_XPATH), cb_承認.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_30日(KEY_XPATH), cb_30日調査対応被験薬区分.Text, tagNo)
         ' An empty selection marks the 30-day node as having no value, instead of leaving an empty
         ' element that could read as a real answer.
         If cb_30日調査対応被験薬区分.Text = "" Then
-            setNoValue(Tag_主たる被験薬以外の届出事項_30日(1), True, tagNo)
+            setNoValue(Tag_主たる被験薬以外の届出事項_30日(KEY_XPATH), True, tagNo)
         Else
-            setNoValue(Tag_主たる被験薬以外の届出事項_30日(1), False, tagNo)
+            setNoValue(Tag_主たる被験薬以外の届出事項_30日(KEY_XPATH), False, tagNo)
         End If
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_成分及び分量(1), tb_成分及び分量.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_製造方法(1), tb_製造方法.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_予定される効能又は効果(1), tb_予定される効能又は効果.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_薬効分類番号(1), tb_薬効分類番号.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_予定される用法及び用量(1), tb_予定される用法及び用量.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_対象疾患(1), tb_対象疾患.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_用法及び用量(1), tb_用法および容量.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_成分及び分量(KEY_XPATH), tb_成分及び分量.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_製造方法(KEY_XPATH), tb_製造方法.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_予定される効能又は効果(KEY_XPATH), tb_予定される効能又は効果.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_薬効分類番号(KEY_XPATH), tb_薬効分類番号.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_予定される用法及び用量(KEY_XPATH), tb_予定される用法及び用量.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_対象疾患(KEY_XPATH), tb_対象疾患.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_用法及び用量(KEY_XPATH), tb_用法および容量.Text, tagNo)
 
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_カルタヘナ_該当(1), cb_カルタヘナ_該当.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_カルタヘナ_詳述(1), tb_カルタヘナ_詳述.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_生物由来_該当(1), cb_生物由来_該当.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_カルタヘナ_該当(KEY_XPATH), cb_カルタヘナ_該当.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_カルタヘナ_詳述(KEY_XPATH), tb_カルタヘナ_詳述.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_生物由来_該当(KEY_XPATH), cb_生物由来_該当.Text, tagNo)
 
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_コンパニオン_該当(1), cb_コンパニオン_該当.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_コンビ_該当(1), cb_コンビ_該当.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_その他(1), tb_その他.Text, tagNo)
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_その他備考(1), tb_その他備考.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_コンパニオン_該当(KEY_XPATH), cb_コンパニオン_該当.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_コンビ_該当(KEY_XPATH), cb_コンビ_該当.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_その他(KEY_XPATH), tb_その他.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_その他備考(KEY_XPATH), tb_その他備考.Text, tagNo)
 
-        setXmlTextData(Tag_主たる被験薬以外の届出事項_副作用の有無(1), cb_副作用.Text, tagNo)
+        setXmlTextData(Tag_主たる被験薬以外の届出事項_副作用の有無(KEY_XPATH), cb_副作用.Text, tagNo)
 
         saveClinXML()
 
@@ -403,13 +401,13 @@ Public Class Fm12_01_InfoCombinationItem
 
         If dgr = DialogResult.Yes Then
             Dim tagNo As Integer = Me.Tag
-            delXmlTextLoop(Tag_主たる被験薬以外の情報_順序番号(1), tagNo)
-            delXmlTextLoop(Tag_主たる被験薬以外の情報_製品の別(1), tagNo)
+            delXmlTextLoop(Tag_主たる被験薬以外の情報_順序番号(KEY_XPATH), tagNo)
+            delXmlTextLoop(Tag_主たる被験薬以外の情報_製品の別(KEY_XPATH), tagNo)
             ' The ID, category and COMB_INFONOTE groups are removed as whole subtrees for this
             ' row, which takes their nested grids and change data with them.
             delXmlTextLoop(MY_XPATH & "/INFOCOMBINATIONID", tagNo)
             delXmlTextLoop(MY_XPATH & "/INFOCOMBINATIONCATEGORY", tagNo)
-            delXmlTextLoop(Tag_主たる被験薬以外の情報_承認(1), tagNo)
+            delXmlTextLoop(Tag_主たる被験薬以外の情報_承認(KEY_XPATH), tagNo)
             delXmlTextLoop(MY_XPATH & "/COMB_INFONOTE", tagNo)
             ' Same signal as after saving: with the save button disabled, closing skips the
             ' unsaved-changes prompt. Setting DialogResult on a form shown modally also closes it.

@@ -55,8 +55,8 @@ Public Class XmlVersionUp
             Dim getNode As Xml.XmlElement = newDocumentElement.SelectSingleNode("//CLINTRIALPLANNOTE/INFOFORMVERSION")
             setNode.ParentNode.InsertAfter(XML_DATA.ImportNode(getNode, True), setNode)
 
-            setNode = XML_DATA.SelectSingleNode(TagInfo.Tag_変更回数(1))
-            getNode = newDocumentElement.SelectSingleNode(TagInfo.Tag_届出区分(1))
+            setNode = XML_DATA.SelectSingleNode(TagInfo.Tag_変更回数(TagInfo.KEY_XPATH))
+            getNode = newDocumentElement.SelectSingleNode(TagInfo.Tag_届出区分(TagInfo.KEY_XPATH))
             setNode.ParentNode.InsertAfter(XML_DATA.ImportNode(getNode, True), setNode)
 
             'add //clintrialplannote/infonote/infoothers_primary 
@@ -88,7 +88,7 @@ Public Class XmlVersionUp
             setNode.ParentNode.InsertAfter(XML_DATA.ImportNode(getNode, True), setNode)
 
             'OTHERCOMMENTを挿入
-            ClinXml.setXmlTextData(TagInfo.Tag_当該届出_その他(1), strOTHERCOMMENTS, 0)
+            ClinXml.setXmlTextData(TagInfo.Tag_当該届出_その他(TagInfo.KEY_XPATH), strOTHERCOMMENTS, 0)
             ClinXml.saveClinXML()
 
         Catch ex As Exception

@@ -152,7 +152,7 @@ Public Class common
 
         Dim tagLoopList As List(Of String()) = TagInfo.Tag_LoopList(parentXpath)
         For Each loopCol As String() In tagLoopList
-            titleList.Add(loopCol(0))
+            titleList.Add(loopCol(TagInfo.KEY_LABEL))
         Next
 
         myDGV.Tag = parentXpath
