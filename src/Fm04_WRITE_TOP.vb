@@ -32,13 +32,13 @@ Public Class Fm04_WRITE_TOP
 
     End Sub
 
-    Private Sub btn_Checker_Click(sender As Object, e As EventArgs) Handles btn_Common.Click
+    Private Sub btn_Common_Click(sender As Object, e As EventArgs) Handles btn_Common.Click
         Dim form As New Fm05_CommonInfoClinTrialPlanNote
         form.StartPosition = FormStartPosition.CenterScreen
         form.ShowDialog()
     End Sub
 
-    Private Sub btn_Folder_Click(sender As Object, e As EventArgs) Handles btn_InfoNote.Click
+    Private Sub btn_InfoNote_Click(sender As Object, e As EventArgs) Handles btn_InfoNote.Click
         ' Any DOC_TYPE other than these two values opens nothing.
         Select Case DOC_TYPE
             Case "治験届"
@@ -52,7 +52,7 @@ Public Class Fm04_WRITE_TOP
         End Select
     End Sub
 
-    Private Sub btn_Setting_Click(sender As Object, e As EventArgs) Handles btn_InfoMedical.Click
+    Private Sub btn_InfoMedical_Click(sender As Object, e As EventArgs) Handles btn_InfoMedical.Click
         Dim form As New Fm07_00_InfoMedicalInstitut
         form.StartPosition = FormStartPosition.CenterScreen
         form.ShowDialog()

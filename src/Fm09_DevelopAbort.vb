@@ -121,7 +121,7 @@ Public Class Fm09_DevelopAbort
     End Sub
 
     ' フォームを閉じる瞬間
-    Private Sub Form6_00_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Fm09_DevelopAbort_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' The save button's Enabled state doubles as the unsaved-changes flag, so any close while
         ' it is enabled asks for confirmation, even with no edits.
         If Me.btn_Save.Enabled = True Then
