@@ -107,21 +107,21 @@ Public Class Fm03_Load
                         Next
                         If 1 < count Then
 
-                            Dim sleep As Integer = 0
+                            Dim nextIndex As Integer = 0
                             ' For example, with children A, SERIALNO1(DELETE), X, Y, SERIALNO1, Z
                             ' at i = 1, the next match is j = 4. Elements 3 down to 1 are removed,
                             ' leaving A, SERIALNO1, Z.
                             For j = i + 1 To xRoot.ChildNodes.Count - 1
                                 If TypeOf xRoot.ChildNodes.Item(j) Is XmlElement Then
                                     If el.Name = xRoot.ChildNodes.Item(j).Name Then
-                                        sleep = j
+                                        nextIndex = j
                                         Exit For
                                     End If
                                 End If
                             Next
                             ' Zero can mean "no later sibling" because j starts at i + 1, which is
                             ' at least 1. In that case every element from i to the end is removed.
-                            If sleep = 0 Then
+                            If nextIndex = 0 Then
                                 ' Removal runs downward, so indices at or below i do not shift and
                                 ' the outer loop stays valid. Only elements are removed; text
                                 ' nodes stay in place.
@@ -132,7 +132,7 @@ Public Class Fm03_Load
                                 Next
 
                             Else
-                                For j = sleep - 1 To i Step -1
+                                For j = nextIndex - 1 To i Step -1
                                     If TypeOf xRoot.ChildNodes.Item(j) Is XmlElement Then
                                         xRoot.RemoveChild(xRoot.ChildNodes.Item(j))
                                     End If
@@ -207,7 +207,7 @@ Public Class Fm03_Load
         XML_DATA.Load(PATH_SAVE_XML)
 
         If rb_VersionUp.Checked Then
-            Dim fromPath = IO.Path.GetDirectoryName(PATH_SAVE_XML) + "/NewVersion_" + IO.Path.GetFileName(PATH_SAVE_XML)
+            Dim newPath = IO.Path.GetDirectoryName(PATH_SAVE_XML) + "/NewVersion_" + IO.Path.GetFileName(PATH_SAVE_XML)
 
             Dim sr = New System.IO.StreamReader(PATH_SAVE_XML, System.Text.Encoding.UTF8)
             Dim buf As String
@@ -218,11 +218,11 @@ Public Class Fm03_Load
             ' overwrites any earlier one.
             If buf.Contains("xsd:noNamespaceSchemaLocation=""xml_schema.xsd""") Then
                 buf = XmlVersionUp.nameUp(buf)
-                Dim sw = New System.IO.StreamWriter(fromPath, False, System.Text.Encoding.UTF8)
+                Dim sw = New System.IO.StreamWriter(newPath, False, System.Text.Encoding.UTF8)
                 sw.Write(buf)
                 sw.Close()
 
-                PATH_SAVE_XML = fromPath
+                PATH_SAVE_XML = newPath
 
                 XML_DATA.Load(PATH_SAVE_XML)
 
@@ -262,21 +262,21 @@ Public Class Fm03_Load
         End If
 
         If rb_Label.Checked Then
-            Dim fromPath = IO.Path.GetDirectoryName(PATH_SAVE_XML) + "/NewLabel_" + IO.Path.GetFileName(PATH_SAVE_XML)
+            Dim newPath = IO.Path.GetDirectoryName(PATH_SAVE_XML) + "/NewLabel_" + IO.Path.GetFileName(PATH_SAVE_XML)
             ' Copying with overwrite replaces any earlier "NewLabel_" file. The copy is the one
             ' edited, and the source is left unchanged.
-            System.IO.File.Copy(PATH_SAVE_XML, fromPath, True)
-            PATH_SAVE_XML = fromPath
+            System.IO.File.Copy(PATH_SAVE_XML, newPath, True)
+            PATH_SAVE_XML = newPath
             XML_DATA.Load(PATH_SAVE_XML)
             XmlVersionUp.labelUp()
 
         End If
 
         If rb_Change.Checked Then
-            Dim fromPath = IO.Path.GetDirectoryName(PATH_SAVE_XML) + "/New_" + IO.Path.GetFileName(PATH_SAVE_XML)
+            Dim newPath = IO.Path.GetDirectoryName(PATH_SAVE_XML) + "/New_" + IO.Path.GetFileName(PATH_SAVE_XML)
             ' Any earlier "New_" file of the same name is overwritten.
-            System.IO.File.Copy(PATH_SAVE_XML, fromPath, True)
-            PATH_SAVE_XML = fromPath
+            System.IO.File.Copy(PATH_SAVE_XML, newPath, True)
+            PATH_SAVE_XML = newPath
             XML_DATA.Load(PATH_SAVE_XML)
             ' This must run before delChangeInfo, which resets STATUS to "NONE" and would erase
             ' the "DELETE" marks this step looks for.

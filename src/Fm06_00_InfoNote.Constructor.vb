@@ -39,12 +39,12 @@ Partial Public Class Fm06_00_InfoNote
         common.setChangeInfoBtnColor(Globals.XML_DATA.SelectSingleNode(MY_XPATH), chgInfoButtonList, -1) '引数：(XPATH, 変更有無ボタンリスト)
 
         'パネルサイズ変更（フォームサイズに追従）
-        Dim myIntSize1 As Integer
+        Dim screenHeight As Integer
         ' Sizing follows the primary screen's height, not the screen the form opens on. For a
         ' 1080-pixel screen the form is 1020 high and Panel1 is 940, so the panel's scroll area
         ' holds every field.
-        myIntSize1 = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
-        Me.Height = myIntSize1 - 60
+        screenHeight = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height
+        Me.Height = screenHeight - 60
         Panel1.Height = Me.Height - 80
 
         '-----------------------------------------------------------------------------------------------------------------------------------------------------------

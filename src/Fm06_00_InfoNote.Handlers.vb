@@ -153,12 +153,11 @@ Partial Public Class Fm06_00_InfoNote
 
 
     Private Sub btn_薬効分類番号検索_Click(sender As Object, e As EventArgs) Handles btn_薬効分類番号検索.Click
-        Dim ntTB = tb_薬効分類番号
         ' The lookup receives the text box itself, not its value. Nothing is read back here after
         ' the dialog closes.
-        Dim stb = New Fm95_FindDrugNumber(ntTB)
-        stb.StartPosition = FormStartPosition.CenterScreen
-        stb.ShowDialog()
+        Dim drugNumberForm = New Fm95_FindDrugNumber(tb_薬効分類番号)
+        drugNumberForm.StartPosition = FormStartPosition.CenterScreen
+        drugNumberForm.ShowDialog()
     End Sub
 
 #End Region

@@ -41,25 +41,24 @@ Public Class Fm07_00_InfoMedicalInstitut
 
     Private Sub loadInfoEachMedicalInstitut()
 
-        Dim keiLangs As List(Of String) = New List(Of String)()
-        keiLangs.Add(Tag_実施医療機関ごとの事項_順序番号(KEY_LABEL))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_実施医療機関の名称(KEY_LABEL))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_実施診療科(KEY_LABEL))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_所在地１(KEY_LABEL))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_所在地２(KEY_LABEL))
-        keiLangs.Add(Tag_実施医療機関ごとの事項_電話番号(KEY_LABEL))
+        Dim columnTitles As List(Of String) = New List(Of String)()
+        columnTitles.Add(Tag_実施医療機関ごとの事項_順序番号(KEY_LABEL))
+        columnTitles.Add(Tag_実施医療機関ごとの事項_実施医療機関の名称(KEY_LABEL))
+        columnTitles.Add(Tag_実施医療機関ごとの事項_実施診療科(KEY_LABEL))
+        columnTitles.Add(Tag_実施医療機関ごとの事項_所在地１(KEY_LABEL))
+        columnTitles.Add(Tag_実施医療機関ごとの事項_所在地２(KEY_LABEL))
+        columnTitles.Add(Tag_実施医療機関ごとの事項_電話番号(KEY_LABEL))
 
         Dim dt As DataTable = New DataTable()
         ' This is set before binding so the DataTable does not add its own columns beside the
         ' designer's.
         dgv_実施医療機関ごとの事項.AutoGenerateColumns = False
 
-        For Each keiLang As String In keiLangs
-            dt.Columns.Add(keiLang, GetType(String))
+        For Each columnTitle As String In columnTitles
+            dt.Columns.Add(columnTitle, GetType(String))
         Next
 
         Dim i As Integer
-        Dim strNol As String
 
         Dim XnlsSiteJunban As XmlNodeList
         Dim XnlsMedicalInstitutNm As XmlNodeList
@@ -92,11 +91,10 @@ Public Class Fm07_00_InfoMedicalInstitut
         dgv_実施医療機関ごとの事項.DataSource = dtv
 
         i = 0
-        ' DataPropertyName is set by column index, so keiLangs must stay in the grid's column
+        ' DataPropertyName is set by column index, so columnTitles must stay in the grid's column
         ' order: 順序番号, 名称, 実施診療科, 所在地1, 所在地2, 電話番号.
-        For Each keiLang As String In keiLangs
-            strNol = keiLang
-            dgv_実施医療機関ごとの事項.Columns(i).DataPropertyName = strNol
+        For Each columnTitle As String In columnTitles
+            dgv_実施医療機関ごとの事項.Columns(i).DataPropertyName = columnTitle
             i = i + 1
         Next
 
@@ -130,7 +128,7 @@ Public Class Fm07_00_InfoMedicalInstitut
 
     End Sub
 
-    Private Sub btn_Add_InfoNameAddressManufactPlant_Click(sender As Object, e As EventArgs) Handles btn_Add_InfoEachMedicalInstitut.Click
+    Private Sub btn_Add_InfoEachMedicalInstitut_Click(sender As Object, e As EventArgs) Handles btn_Add_InfoEachMedicalInstitut.Click
 
         Dim result As DialogResult
         Dim targetNode As XmlElement

@@ -376,14 +376,14 @@ Public Class Fm07_99_LoopInputForm
                     End If
 
                     Dim xChildList As Xml.XmlNodeList = xRoot.SelectNodes("./" & wkTag)
-                    Dim moveXElement As Xml.XmlElement = xChildList.Item(ROW_INDEX)
+                    Dim removeXElement As Xml.XmlElement = xChildList.Item(ROW_INDEX)
 
                     ' A tag with a single occurrence is never removed, so the last entry stays in
                     ' place and the user is told to clear its text instead.
                     If xChildList.Count = 1 Then
                         lastFlg = True
                     Else
-                        xRoot.RemoveChild(moveXElement)
+                        xRoot.RemoveChild(removeXElement)
                     End If
 
                 End If

@@ -59,36 +59,36 @@ Public Class Fm10_outputWord
         Dim oApplication As Word.Application = Nothing
         Try
             Dim saveWordPath As String
-            Dim htmlData As String = String.Empty
+            Dim wordText As String = String.Empty
 
-            htmlData &= TagInfo.Tag_届出年月日(TagInfo.KEY_LABEL) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_届出年月日(TagInfo.KEY_XPATH))
-            htmlData &= vbCrLf
+            wordText &= TagInfo.Tag_届出年月日(TagInfo.KEY_LABEL) & vbTab
+            wordText &= ClinXml.getXmlTextData(TagInfo.Tag_届出年月日(TagInfo.KEY_XPATH))
+            wordText &= vbCrLf
 
             Select Case docType
                 Case "治験届"
-                    htmlData &= "独立行政法人医薬品医療機器総合機構理事長　殿" & vbCrLf
+                    wordText &= "独立行政法人医薬品医療機器総合機構理事長　殿" & vbCrLf
                 Case "開発中止届"
-                    htmlData &= "厚生労働省医薬・生活衛生局医薬品審査管理課長　殿" & vbCrLf
+                    wordText &= "厚生労働省医薬・生活衛生局医薬品審査管理課長　殿" & vbCrLf
             End Select
 
-            htmlData &= TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_LABEL) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_XPATH))
-            htmlData &= vbCrLf
+            wordText &= TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_LABEL) & vbTab
+            wordText &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の名称(TagInfo.KEY_XPATH))
+            wordText &= vbCrLf
 
-            htmlData &= TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_LABEL) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_XPATH))
-            htmlData &= vbCrLf
+            wordText &= TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_LABEL) & vbTab
+            wordText &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_届出者の代表者の氏名(TagInfo.KEY_XPATH))
+            wordText &= vbCrLf
 
-            htmlData &= TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_LABEL) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_XPATH))
-            htmlData &= vbCrLf
+            wordText &= TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_LABEL) & vbTab
+            wordText &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地１(TagInfo.KEY_XPATH))
+            wordText &= vbCrLf
 
-            htmlData &= TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_LABEL) & vbTab
-            htmlData &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_XPATH))
-            htmlData &= vbCrLf
-            htmlData &= vbCrLf
-            htmlData &= vbCrLf
+            wordText &= TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_LABEL) & vbTab
+            wordText &= ClinXml.getXmlTextData(TagInfo.Tag_治験届出者に関する情報_所在地２(TagInfo.KEY_XPATH))
+            wordText &= vbCrLf
+            wordText &= vbCrLf
+            wordText &= vbCrLf
 
             Dim vl As Xml.XmlNodeList = XML_DATA.SelectNodes("//CLINTRIALPLANNOTE//VARIABLELABEL")
             For Each item As Xml.XmlElement In vl
@@ -111,14 +111,14 @@ Public Class Fm10_outputWord
                     labeltext = labeltext.Insert(50 - espcnt, vbCrLf)
                 End If
 
-                htmlData &= label & labeltext & vbTab
+                wordText &= label & labeltext & vbTab
 
                 ' Only the parent's own text node is taken, so values held in child elements are
                 ' not written.
                 If item.ParentNode.SelectSingleNode("./text()") IsNot Nothing Then
-                    htmlData &= item.ParentNode.SelectSingleNode("./text()").InnerText
+                    wordText &= item.ParentNode.SelectSingleNode("./text()").InnerText
                 End If
-                htmlData &= vbCrLf
+                wordText &= vbCrLf
 
                 Dim prtnode As Xml.XmlNode = item.ParentNode
                 If prtnode.SelectSingleNode("./@STATUS") IsNot Nothing Then
@@ -139,18 +139,18 @@ Public Class Fm10_outputWord
                     End Select
 
                     If prtnode.SelectSingleNode("./CHANGEDATE") IsNot Nothing Then
-                        htmlData &= label & statText & "日付】" & vbTab & prtnode.SelectSingleNode("./CHANGEDATE").InnerText & vbCrLf
+                        wordText &= label & statText & "日付】" & vbTab & prtnode.SelectSingleNode("./CHANGEDATE").InnerText & vbCrLf
                     End If
                     If prtnode.SelectSingleNode("./CHANGEREASON") IsNot Nothing Then
-                        htmlData &= label & statText & "理由】" & vbTab & prtnode.SelectSingleNode("./CHANGEREASON").InnerText & vbCrLf
+                        wordText &= label & statText & "理由】" & vbTab & prtnode.SelectSingleNode("./CHANGEREASON").InnerText & vbCrLf
                     End If
                 End If
 
             Next
 
             ' One trailing line break is dropped so Word does not end with an empty paragraph.
-            If htmlData.Substring(htmlData.Length - 2) = vbCrLf Then
-                htmlData = htmlData.Remove(htmlData.Length - 2)
+            If wordText.Substring(wordText.Length - 2) = vbCrLf Then
+                wordText = wordText.Remove(wordText.Length - 2)
             End If
 
             '出力パス指定
@@ -165,10 +165,10 @@ Public Class Fm10_outputWord
             With oParagraph.Range
                 .Font.Size = 9
                 .Font.Name = "ＭＳ 明朝"
-                .Text = htmlData
+                .Text = wordText
             End With
 
-            Dim shuflg As Boolean = False
+            Dim shadeFlg As Boolean = False
             Dim spcCnt As Integer = 0
             Dim color As Word.WdColor = Word.WdColor.wdColorYellow
             ' Paragraphs from the third on are scanned. A 【追加理由】 or 【削除理由】 line starts a
@@ -180,14 +180,14 @@ Public Class Fm10_outputWord
                 Dim text As String = doc.Range.Text
                 Dim spccntTmp As Integer = text.Length - text.TrimStart.Length
 
-                If shuflg Then
+                If shadeFlg Then
                     If spcCnt < spccntTmp Then
                         doc.Range.Shading.BackgroundPatternColor = color
                     ElseIf spcCnt > spccntTmp Then
-                        shuflg = False
+                        shadeFlg = False
                         spcCnt = 0
                     ElseIf text.TrimStart.IndexOf("順序番号") = 0 Then
-                        shuflg = False
+                        shadeFlg = False
                         spcCnt = 0
                     Else
                         doc.Range.Shading.BackgroundPatternColor = color
@@ -204,7 +204,7 @@ Public Class Fm10_outputWord
                     doc.Range.Shading.BackgroundPatternColor = color
                 ElseIf text.Contains("【追加理由】") Or text.Contains("【削除理由】") Then
                     doc.Range.Shading.BackgroundPatternColor = color
-                    shuflg = True
+                    shadeFlg = True
                     spcCnt = spccntTmp
                 End If
 

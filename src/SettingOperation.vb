@@ -5,7 +5,7 @@ Public Class SettingOperation
 
     Public Sub New()
         If File.Exists(Path.Combine(Globals.PATH_APP, Globals.PATH_SETTING)) Then
-            CType(setXml, XmlDocument).Load(Path.Combine(Globals.PATH_APP, Globals.PATH_SETTING))
+            setXml.Load(Path.Combine(Globals.PATH_APP, Globals.PATH_SETTING))
         Else
             MsgBox("設定ファイルが存在しません。管理者にご相談ください（リリースモード）" & vbCrLf & Path.Combine(Globals.PATH_APP, Globals.PATH_SETTING))
             Exit Sub

@@ -11,7 +11,6 @@ Public Class XmlVersionUp
     Public Shared VLabelList As New List(Of String())
 
     Public Shared Function nameUp(ByVal xmlString As String) As String
-        Dim ret As String
         Dim strTmp As String = xmlString
         strTmp = strTmp.Replace("xsd:noNamespaceSchemaLocation=""xml_schema.xsd""", "xsd:noNamespaceSchemaLocation=""iykckn_all_v3_0_0.xsd""")
         ' Each pair matches the whole element text, so 剤型コード does not match inside 剤型コード情報 and
@@ -21,9 +20,8 @@ Public Class XmlVersionUp
             Dim repStr As String = "<VARIABLELABEL>" + dat(1) + "</VARIABLELABEL>"
             strTmp = strTmp.Replace(orgStr, repStr)
         Next
-        ret = strTmp
 
-        Return ret
+        Return strTmp
     End Function
 
     Public Shared Sub FileUp()

@@ -70,7 +70,7 @@ Public Class common
                 Dim tempBtn As Button = CType(cCont, Button)
                 If Not tempBtn.Text = "" Then
                     If 0 <= tempBtn.Text.IndexOf("変更情報") Then
-                        btnList.Add(CType(cCont, Button))
+                        btnList.Add(tempBtn)
                     End If
                 End If
                 tempBtn = Nothing
@@ -250,27 +250,27 @@ Public Class common
 
         Dim MyDataGridView As DataGridView = CType(sender, DataGridView)
         Dim myXpath As String = CStr(MyDataGridView.Tag)
-        Dim getParent As Object
+        Dim inputForm As Object
         Dim i As Integer
 
         If 0 <= myXpath.IndexOf("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT") Then
             i = CType(getParentForm(MyDataGridView).Tag, Integer)
-            getParent = New Fm07_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, i, myXpath)
+            inputForm = New Fm07_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, i, myXpath)
         ElseIf myXpath = "//CLINTRIALPLANNOTE/INFONOTE/INFOPERSONFILLNOTE" Then
-            getParent = New Fm06_01_InfoPersonFillNote(MyDataGridView.Rows(e.RowIndex), e.RowIndex)
+            inputForm = New Fm06_01_InfoPersonFillNote(MyDataGridView.Rows(e.RowIndex), e.RowIndex)
         ElseIf myXpath = "//CLINTRIALPLANNOTE/INFONOTE/INFOOTHERS_PROTOCOL/INFOCOMBEQUIPMENT" Then
-            getParent = New Fm11_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, myXpath)
+            inputForm = New Fm11_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, myXpath)
         ElseIf myXpath = "//CLINTRIALPLANNOTE/INFOREFCLINTRIALPLANNOTER" Then
-            getParent = New Fm11_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, myXpath)
+            inputForm = New Fm11_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, myXpath)
         ElseIf 0 <= myXpath.IndexOf("//CLINTRIALPLANNOTE/INFOCOMBINATION") Then
             i = CType(getParentForm(MyDataGridView).Tag, Integer)
-            getParent = New Fm12_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, i, myXpath)
+            inputForm = New Fm12_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, i, myXpath)
         Else
-            getParent = New Fm06_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, myXpath)
+            inputForm = New Fm06_99_LoopInputForm(MyDataGridView.Rows(e.RowIndex), e.RowIndex, myXpath)
         End If
 
-        getParent.StartPosition = FormStartPosition.CenterScreen
-        If getParent.ShowDialog() = DialogResult.OK Then
+        inputForm.StartPosition = FormStartPosition.CenterScreen
+        If inputForm.ShowDialog() = DialogResult.OK Then
             Dim titleList As New List(Of String)
 
             For Each col As DataGridViewColumn In MyDataGridView.Columns
@@ -296,27 +296,27 @@ Public Class common
         Dim MyButton As Button = CType(sender, Button)
 
         Dim myXpath As String = CStr(MyButton.Tag)
-        Dim getParent As Object
+        Dim inputForm As Object
         Dim i As Integer
 
         If 0 <= myXpath.IndexOf("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT") Then
             i = CType(getParentForm(MyButton).Tag, Integer)
-            getParent = New Fm07_99_LoopInputForm(i, myXpath)
+            inputForm = New Fm07_99_LoopInputForm(i, myXpath)
         ElseIf myXpath = "//CLINTRIALPLANNOTE/INFONOTE/INFOPERSONFILLNOTE" Then
-            getParent = New Fm06_01_InfoPersonFillNote()
+            inputForm = New Fm06_01_InfoPersonFillNote()
         ElseIf myXpath = "//CLINTRIALPLANNOTE/INFONOTE/INFOOTHERS_PROTOCOL/INFOCOMBEQUIPMENT" Then
-            getParent = New Fm11_99_LoopInputForm(myXpath)
+            inputForm = New Fm11_99_LoopInputForm(myXpath)
         ElseIf myXpath = "//CLINTRIALPLANNOTE/INFOREFCLINTRIALPLANNOTER" Then
-            getParent = New Fm11_99_LoopInputForm(myXpath)
+            inputForm = New Fm11_99_LoopInputForm(myXpath)
         ElseIf 0 <= myXpath.IndexOf("//CLINTRIALPLANNOTE/INFOCOMBINATION") Then
             i = CType(getParentForm(MyButton).Tag, Integer)
-            getParent = New Fm12_99_LoopInputForm(i, myXpath)
+            inputForm = New Fm12_99_LoopInputForm(i, myXpath)
         Else
-            getParent = New Fm06_99_LoopInputForm(myXpath)
+            inputForm = New Fm06_99_LoopInputForm(myXpath)
         End If
 
-        getParent.StartPosition = FormStartPosition.CenterScreen
-        If getParent.ShowDialog() = DialogResult.OK Then
+        inputForm.StartPosition = FormStartPosition.CenterScreen
+        If inputForm.ShowDialog() = DialogResult.OK Then
             Dim tmpDGV As New DataGridView
 
             Dim tmpCont As Control = getParentForm(MyButton)
