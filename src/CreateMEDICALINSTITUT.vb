@@ -3,10 +3,6 @@
 ''' whose columns from DATA_COL_START on hold one site each.
 ''' </summary>
 Public Class CreateMEDICALINSTITUT
-    ''' <summary>
-    ''' Only the top-level label scan uses this constant; the nested blocks read labels with a
-    ''' literal 1, so changing it alone moves just that scan.
-    ''' </summary>
     Private Const TAG_COL As Integer = 1
     ''' <summary>
     ''' The first column whose serial-number cell is empty ends the import, so sites must sit in
@@ -209,7 +205,7 @@ Public Class CreateMEDICALINSTITUT
             ' already present, with Seq2 at 0, and is written even when its serial cell is blank.
             ' Labels not listed below are ignored.
             For seq_row = Tag_治験責任医師に関する情報のをエクセルでの位置 To Tag_治験分担医師に関する情報のエクセルでの位置 Step 1
-                check_seq = Convert.ToString(array(seq_row, 1))
+                check_seq = Convert.ToString(array(seq_row, TAG_COL))
                 ' A later 順序番号 row opens a new entry, and an empty one in this column ends the
                 ' block early. Every field row below it fills the Seq2-th node of that field.
                 If (seq_row <> Tag_治験責任医師に関する情報のをエクセルでの位置) And (check_seq.Equals("順序番号")) Then
@@ -283,7 +279,7 @@ Public Class CreateMEDICALINSTITUT
             ' Same entry rules as the investigator block. This block ends at the row before the
             ' product-quantity heading.
             For seq_row = Tag_治験分担医師に関する情報のをエクセルでの位置 To Tag_治験使用薬治験使用機器相当治験使用製品相当数量情報のエクセルでの位置 Step 1
-                check_seq = Convert.ToString(array(seq_row, 1))
+                check_seq = Convert.ToString(array(seq_row, TAG_COL))
                 If (seq_row <> Tag_治験分担医師に関する情報のをエクセルでの位置) And (check_seq.Equals("順序番号")) Then
                     If Convert.ToString(array(seq_row, col)).Length = 0 Then
                         Exit For
@@ -341,7 +337,7 @@ Public Class CreateMEDICALINSTITUT
 
             ' Same entry rules. This block ends at the row before the planned-subject label.
             For seq_row = Tag_治験使用薬治験使用機器相当治験使用製品相当数量情報のをエクセルでの位置 To Tag_実施医療機関予定被験者数のエクセルでの位置 Step 1
-                check_seq = Convert.ToString(array(seq_row, 1))
+                check_seq = Convert.ToString(array(seq_row, TAG_COL))
                 If (seq_row <> Tag_治験使用薬治験使用機器相当治験使用製品相当数量情報のをエクセルでの位置) And (check_seq.Equals("順序番号")) Then
                     If Convert.ToString(array(seq_row, col)).Length = 0 Then
                         Exit For
@@ -437,7 +433,7 @@ Public Class CreateMEDICALINSTITUT
             ' and 住所２ here do not clash with the review-board rows, because the row ranges do not
             ' overlap.
             For seq_row = Tag_治験の実施に係る業務の一部を実施医療機関から受託する者治験施設支援機関ＳＭＯ等の氏名住所及び委託する業務の範囲を入れるエクセルでの位置 To Tag_倫理審査委員会のエクセルでの位置 Step 1
-                check_seq = Convert.ToString(array(seq_row, 1))
+                check_seq = Convert.ToString(array(seq_row, TAG_COL))
                 If (seq_row <> Tag_治験の実施に係る業務の一部を実施医療機関から受託する者治験施設支援機関ＳＭＯ等の氏名住所及び委託する業務の範囲を入れるエクセルでの位置) And (check_seq.Equals("順序番号")) Then
                     If Convert.ToString(array(seq_row, col)).Length = 0 Then
                         Exit For
@@ -507,7 +503,7 @@ Public Class CreateMEDICALINSTITUT
             Seq2 = 0
             ' Same entry rules. This block ends at the row before the その他 label.
             For seq_row = Tag_倫理審査委員会をを入れるエクセルでの位置 To Tag_その他のエクセルでの位置 Step 1
-                check_seq = Convert.ToString(array(seq_row, 1))
+                check_seq = Convert.ToString(array(seq_row, TAG_COL))
                 If (seq_row <> Tag_倫理審査委員会をを入れるエクセルでの位置) And (check_seq.Equals("順序番号")) Then
                     If Convert.ToString(array(seq_row, col)).Length = 0 Then
                         Exit For

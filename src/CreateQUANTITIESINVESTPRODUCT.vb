@@ -124,7 +124,7 @@ Public Class CreateQUANTITIESINVESTPRODUCT
 
                 '実施医療機関被験者数
                 For y As Integer = DATA_ROW_FINISH + 1 To array.GetLength(0)
-                    Dim xKey2 As String = Convert.ToString(array(y, 1))
+                    Dim xKey2 As String = Convert.ToString(array(y, TAG_COL))
                     Select Case xKey2
                         Case "実施医療機関予定被験者数"
                             ClinXml.setXmlTextData(CType(Globals.XML_DATA.SelectNodes(TagInfo.Tag_実施医療機関ごとの事項_実施医療機関予定被験者数(TagInfo.KEY_XPATH))(Index), XmlElement), Convert.ToString(array(y, x)))
