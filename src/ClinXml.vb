@@ -12,7 +12,6 @@ Public Class ClinXml
         With w
             .Formatting = Formatting.Indented '字下げする
             .IndentChar = vbTab              '字下げする文字をタブにする
-            ' With a tab as the indent character, each nesting level gets exactly one tab.
             .Indentation = 1                 '字下げの長さを 1 文字にする
         End With
 

@@ -579,9 +579,7 @@ Public Class CreateMEDICALINSTITUT
 
         Dim xmlNodeTargetSY As System.Xml.XmlElement
         xmlNodeTargetSY = XML_DATA.SelectSingleNode(TagInfo.Tag_脚注(TagInfo.KEY_XPATH))
-        ' ImportNode is needed because the built node belongs to xmlDocTemplate, and inserting a
-        ' node owned by another XmlDocument throws. The block is placed before the node found
-        ' through TagInfo.Tag_脚注(TagInfo.KEY_XPATH).
+        ' The block is placed before the node found through TagInfo.Tag_脚注(TagInfo.KEY_XPATH).
         xmlNodeTargetSY.ParentNode.InsertBefore(XML_DATA.ImportNode(xmlGPNodeInfoEachMEDICALINSTITUT, True), xmlNodeTargetSY)
 
     End Sub

@@ -118,8 +118,6 @@ Public Class CreateQUANTITIESINVESTPRODUCT
                 xElement.ParentNode.RemoveChild(xElement)
                 xItemList = Globals.XML_DATA.SelectNodes("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT/INFOSUBINVESTIGATOR")
                 Dim xElement2 As XmlElement = CType(xItemList(Index), XmlElement)
-                ' ImportNode is required because xDesNode belongs to the template document, not to
-                ' Globals.XML_DATA.
                 xElement2.ParentNode.InsertAfter(Globals.XML_DATA.ImportNode(xDesNode, True), xElement2)
 
                 '実施医療機関被験者数

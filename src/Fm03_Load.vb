@@ -192,7 +192,6 @@ Public Class Fm03_Load
         ' PATH_SAVE_XML and XML_DATA are changed.
         Try
             Dim docA As New XmlDocument()
-            ' With no resolver, DTDs and external entities are not fetched while loading.
             docA.XmlResolver = Nothing
             docA.Load(path)
         Catch ex As Exception
@@ -326,7 +325,6 @@ Public Class Fm03_Load
 
     Private Sub tb_File_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles tb_File.DragEnter
         If e.Data.GetDataPresent(DataFormats.FileDrop) Then
-            ' Copy only signals that the drop is accepted. Nothing is copied here.
             e.Effect = DragDropEffects.Copy
         Else
             e.Effect = DragDropEffects.None

@@ -11,8 +11,6 @@ Public Class Fm05_CommonInfoClinTrialPlanNote
         common.getChgInfoBtnList(chgInfoButtonList, Me)
         ' データ更新ボタンのイベントを設定する
         For Each chgInfoButton As Button In chgInfoButtonList
-            ' These buttons have no Handles clause, so one shared handler is attached here and
-            ' tells them apart by Tag.
             AddHandler chgInfoButton.Click, New EventHandler(AddressOf chgInfoButton_Click)
         Next
 

@@ -51,7 +51,6 @@ Partial Public Class Fm06_00_InfoNote
         '各コントロールの属性設定
         '-----------------------------------------------------------------------------------------------------------------------------------------------------------
         With tb_届出年月日
-            ' The length limit becomes MaxLength through CInt, which throws if it is not numeric.
             .Text = getXmlTextData(TagInfo.Tag_届出年月日(TagInfo.KEY_XPATH))
             .MaxLength = CInt(TagInfo.Tag_届出年月日(TagInfo.KEY_LIMIT))
             ' Date fields get two handlers: KeyPress filtering while typing, and common.checkDate
@@ -160,8 +159,6 @@ Partial Public Class Fm06_00_InfoNote
             .Items.Add("4：第Ⅰ/Ⅱ相")
             .Items.Add("5：第Ⅱ/Ⅲ相")
             .Items.Add("6：第Ⅰ/Ⅲ相")
-            ' The name myString1 can be declared again in each With block, because each With block
-            ' is its own scope.
             Dim myString1 As String
             myString1 = getXmlTextData(TagInfo.Tag_開発の相(TagInfo.KEY_XPATH))
             ' Each stored code selects the item one place after it, because the blank item sits at

@@ -3,10 +3,6 @@ Partial Public Class Fm06_00_InfoNote
 
 #Region "Gロジック"
 
-    ''' <summary>
-    ''' There is no Handles clause, so this runs only for buttons whose Click is attached to it
-    ''' elsewhere.
-    ''' </summary>
     Private Sub chgInfoButton_Click(sender As System.Object, e As System.EventArgs)
 
         Dim btn As Button = sender

@@ -18,10 +18,6 @@ Partial Public Class Fm06_00_InfoNote
     Friend WithEvents Column6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column7 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Column8 As System.Windows.Forms.DataGridViewTextBoxColumn
-    ''' <summary>
-    ''' These columns use the unqualified type name. They compile only while System.Windows.Forms is
-    ''' imported for this file or the project.
-    ''' </summary>
     Friend WithEvents Column9 As DataGridViewTextBoxColumn
     Friend WithEvents Column10 As DataGridViewTextBoxColumn
     Friend WithEvents Column11 As DataGridViewTextBoxColumn

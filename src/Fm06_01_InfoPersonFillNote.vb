@@ -197,8 +197,7 @@ Public Class Fm06_01_InfoPersonFillNote
             Dim bufferElementParent As XmlElement = DirectCast(Me.xElement.SelectSingleNode(Me.MY_XPATH), XmlElement)
             For Each loopNode As XmlElement In bufferElementParent.ChildNodes
                 ' VARIABLELABEL stays in the template; only the data elements are copied into
-                ' XML_DATA. ImportNode is needed because these nodes belong to a different
-                ' XmlDocument.
+                ' XML_DATA.
                 If loopNode.Name <> "VARIABLELABEL" Then
                     treatAsParents.AppendChild(XML_DATA.ImportNode(loopNode, True))
                 End If
@@ -280,7 +279,6 @@ Public Class Fm06_01_InfoPersonFillNote
             '下位の情報も削除
             delXmlTextLoop("//CLINTRIALPLANNOTE/INFONOTE/INFOPERSONFILLNOTE/INFOPERSONASSIGNNOTE", Me.ROW_INDEX)
 
-            ' On a modal form, setting DialogResult also closes it.
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
 
         End If

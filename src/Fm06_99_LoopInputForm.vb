@@ -178,7 +178,6 @@ Public Class Fm06_99_LoopInputForm
                                 .TextAlign = tb_順序番号.TextAlign
                                 .Multiline = tb_順序番号.Multiline
                                 .Location() = New Point(tb_順序番号.Location.X, tb_順序番号.Location.Y + tate)
-                                ' CInt throws if the tag entry's length is not numeric.
                                 .MaxLength = CInt(loopTagData(TagInfo.KEY_LIMIT))
                                 If loopTagData(TagInfo.KEY_TYPE) = "Num" Then
                                     AddHandler .KeyPress, AddressOf common.InputOnlyNumber    ' 数値のみ入力可能
@@ -274,7 +273,6 @@ Public Class Fm06_99_LoopInputForm
             For Each child As XmlElement In wsElement.ChildNodes
                 ' VARIABLELABELはコピーしない
                 If child.Name <> C_VARIABLELABEL Then
-                    ' ImportNode is needed because the nodes belong to the template document.
                     ' Appending them adds one more occurrence of each element, which becomes the
                     ' next row. Deep import carries along any change information edited in add
                     ' mode.
@@ -363,8 +361,7 @@ Public Class Fm06_99_LoopInputForm
                 End If
             Next
 
-            ' Setting DialogResult on a dialog shown with ShowDialog closes it. When the last
-            ' entry is refused, the form stays open.
+            ' When the last entry is refused, the form stays open.
             If delFlg Then
                 ' 最後の1データの場合
                 MsgBox("最後の1件は削除できません。" & vbCrLf & _
@@ -381,7 +378,6 @@ Public Class Fm06_99_LoopInputForm
     Private Sub btn_Close_Click(ByVal sender As System.Object, _
                                 ByVal e As System.EventArgs) _
                             Handles btn_Close.Click
-        ' Closing without setting DialogResult makes ShowDialog return Cancel.
         Me.Close()
     End Sub
 

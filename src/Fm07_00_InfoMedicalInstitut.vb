@@ -32,7 +32,6 @@ Public Class Fm07_00_InfoMedicalInstitut
         ' 脚注取得
         With tb_脚注
             .Text = getXmlTextData(Tag_脚注(KEY_XPATH))
-            ' CInt throws if the length entry is not numeric.
             .MaxLength = CInt(Tag_脚注(KEY_LIMIT))
         End With
 
@@ -149,7 +148,6 @@ Public Class Fm07_00_InfoMedicalInstitut
             ' the first INFOEACHMEDICALINSTITUT node; the reload then counts it as a new site row.
             For Each targetNode In xmlDoc.DocumentElement.SelectSingleNode("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT").ChildNodes
                 If targetNode.Name <> "VARIABLELABEL" Then
-                    ' ImportNode is needed because the template nodes belong to another document.
                     XML_DATA.SelectSingleNode("//CLINTRIALPLANNOTE/INFOMEDICALINSTITUT/INFOEACHMEDICALINSTITUT").AppendChild(XML_DATA.ImportNode(targetNode, True))
                 End If
             Next

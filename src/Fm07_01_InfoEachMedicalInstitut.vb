@@ -251,8 +251,6 @@ Public Class Fm07_01_InfoEachMedicalInstitut
             ' Disable Save so that the close caused by the next line skips the unsaved-changes
             ' prompt.
             Me.btn_Save.Enabled = False
-            ' Setting DialogResult on a form shown with ShowDialog closes it and reports OK to the
-            ' caller.
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If
     End Sub

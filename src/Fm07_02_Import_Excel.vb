@@ -142,7 +142,6 @@ Public Class Fm07_02_Import_Excel
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub btn_Close_Click(sender As System.Object, e As System.EventArgs) Handles btn_Close.Click
-        ' Closing without setting DialogResult makes ShowDialog return Cancel.
         Me.Close()
     End Sub
 End Class

@@ -140,8 +140,7 @@ Public Class Fm11_99_LoopInputForm
                         End If
 
                         ' If several entries match, the last one wins. If none matches, data stays
-                        ' Nothing and data(TagInfo.KEY_TYPE) fails. The maximum length must be
-                        ' numeric for CInt.
+                        ' Nothing and data(TagInfo.KEY_TYPE) fails.
                         For Each iData As String() In dataList
                             If (iData(TagInfo.KEY_TAG) = iNode.Name) Then
                                 data = iData
@@ -357,8 +356,6 @@ Public Class Fm11_99_LoopInputForm
             If (lastFlg) Then
                 MsgBox("最後の1件は削除できません。" & vbCrLf & "テキストを削除してください。")
             Else
-                ' Setting DialogResult closes the modal form. When the last entry is refused, the
-                ' form stays open.
                 Me.DialogResult = DialogResult.OK
             End If
         End If

@@ -122,8 +122,6 @@ Public Class Fm12_00_InfoCombination
             Dim xmlDoc As Xml.XmlDocument = New XmlDocument
             xmlDoc.LoadXml(My.Resources.XML_TEMPLATE)
             For Each xmlEle As XmlElement In xmlDoc.DocumentElement.SelectSingleNode("//CLINTRIALPLANNOTE/INFOCOMBINATION").ChildNodes
-                ' Every template child except VARIABLELABEL is appended. ImportNode is needed
-                ' because the template nodes belong to another XmlDocument.
                 If xmlEle.Name <> "VARIABLELABEL" Then
                     XML_DATA.SelectSingleNode("//CLINTRIALPLANNOTE/INFOCOMBINATION").AppendChild(XML_DATA.ImportNode(xmlEle, True))
                 End If

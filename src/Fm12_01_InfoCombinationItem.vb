@@ -410,7 +410,7 @@ Public Class Fm12_01_InfoCombinationItem
             delXmlTextLoop(Tag_主たる被験薬以外の情報_承認(KEY_XPATH), tagNo)
             delXmlTextLoop(MY_XPATH & "/COMB_INFONOTE", tagNo)
             ' Same signal as after saving: with the save button disabled, closing skips the
-            ' unsaved-changes prompt. Setting DialogResult on a form shown modally also closes it.
+            ' unsaved-changes prompt.
             btn_Save.Enabled = False
             Me.DialogResult = Windows.Forms.DialogResult.OK
         End If

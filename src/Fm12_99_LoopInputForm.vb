@@ -375,8 +375,6 @@ Public Class Fm12_99_LoopInputForm
                 MsgBox("最後の1件は削除できません。" & vbCrLf & _
                        "テキストを削除してください。")
             Else
-                ' Setting DialogResult on a modal dialog closes it and tells the caller to
-                ' refresh.
                 Me.DialogResult = Windows.Forms.DialogResult.OK
             End If
 

@@ -122,8 +122,6 @@ Public Class Fm91_Setting
         Me.SettingXmlOpe.prCheckerPath = CheckerPath
         Me.SettingXmlOpe.prFolderPath = FolderPath
 
-        ' Setting DialogResult closes the form when it is shown modally and returns OK to the
-        ' caller; the close button does not set OK.
         DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 

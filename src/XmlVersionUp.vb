@@ -48,8 +48,6 @@ Public Class XmlVersionUp
         Try
             'add XML_DATA//clintrialplannote/infoformversion 
             Dim setNode As Xml.XmlElement = XML_DATA.SelectSingleNode("//CLINTRIALPLANNOTE/VARIABLELABEL")
-            ' ImportNode makes a deep copy owned by XML_DATA, because nodes from the template
-            ' document cannot be inserted directly.
             Dim getNode As Xml.XmlElement = newDocumentElement.SelectSingleNode("//CLINTRIALPLANNOTE/INFOFORMVERSION")
             setNode.ParentNode.InsertAfter(XML_DATA.ImportNode(getNode, True), setNode)
 
