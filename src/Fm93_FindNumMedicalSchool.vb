@@ -8,10 +8,10 @@ Public Class Fm93_FindNumMedicalSchool
     ''' <summary>
     ''' The chosen number is written into the given caller's text box.
     ''' </summary>
-    Sub New(ByVal parentFormButton As TextBox)
+    Sub New(ByVal parentTextBox As TextBox)
 
         InitializeComponent()
-        tbNumMedical = parentFormButton
+        tbNumMedical = parentTextBox
 
         '大学番号リスト読み込み
         Using s As New StreamReader(Path.Combine(PATH_APP, PATH_NUMMEDICALSCHOOL), False)

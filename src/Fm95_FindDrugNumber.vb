@@ -4,12 +4,12 @@ Public Class Fm95_FindDrugNumber
     Dim DRUG_NUMBER_3 As New List(Of String)
     Dim tbDrugNumber As New System.Windows.Forms.TextBox
 
-    Sub New(ByVal parentFormButton As TextBox)
+    Sub New(ByVal parentTextBox As TextBox)
 
         ' この呼び出しは、Windows フォーム デザイナで必要です。
         InitializeComponent()
         ' The caller's TextBox is kept by reference; Save writes into it.
-        tbDrugNumber = parentFormButton
+        tbDrugNumber = parentTextBox
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
         Using sr As New System.IO.StreamReader(System.IO.Path.Combine(PATH_APP, _
                                                                        PATH_DRUGNUMBER), False)

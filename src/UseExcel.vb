@@ -11,12 +11,12 @@ Public Class UseExcel
     ''' is released.
     ''' </summary>
     Public Shared Function getArrayFromExcel(ByVal readFilePath As String) As Object
-        Dim xp As Excel.Application
+        Dim xlApp As Excel.Application
         Dim xlBook As Excel.Workbook
         Dim xlSheets As Excel.Sheets
         Dim xlSheet As Excel.Worksheet
 
-        xp = Nothing   'エクセルのアプリケーション設定
+        xlApp = Nothing   'エクセルのアプリケーション設定
         xlBook = Nothing
         xlSheets = Nothing
         xlSheet = Nothing
@@ -24,61 +24,61 @@ Public Class UseExcel
         'Usedange は、Worksheetで一度でも触ったことがあるセル範囲を指す
         'Ragne.Texts       で　セルに入っているデータ配列
         'Range.Value      で　セルに入除菌データがコピーされてる形式のデータになる.ためExcel上の存在するSheetの書式を反映したデータではない
-        Dim xxlUsedRange_Sheet3 As Excel.Range
-        Dim xp3_1 As Excel.Range
-        Dim xp3_2 As Excel.Range
-        Dim xxlDataRange_Sheet3 As Excel.Range
+        Dim xlUsedRange As Excel.Range
+        Dim xlFirstCell As Excel.Range
+        Dim xlLastCell As Excel.Range
+        Dim xlDataRange As Excel.Range
 
-        xp3_1 = Nothing
-        xp3_2 = Nothing
-        xxlUsedRange_Sheet3 = Nothing
-        xxlDataRange_Sheet3 = Nothing
+        xlFirstCell = Nothing
+        xlLastCell = Nothing
+        xlUsedRange = Nothing
+        xlDataRange = Nothing
 
 
         Dim ArrayData(,) As Object
         Dim LogText As New StringBuilder()
 
         Try
-            xp = New Excel.Application
-            '「xp.」と入力するとVBも入力候補を表示する(インテリセンス)
-            xp.Visible = False
+            xlApp = New Excel.Application
+            '「xlApp.」と入力するとVBも入力候補を表示する(インテリセンス)
+            xlApp.Visible = False
 
 
-            xlBook = xp.Workbooks.Open(readFilePath)
+            xlBook = xlApp.Workbooks.Open(readFilePath)
 
             xlSheets = xlBook.Worksheets
 
             '".Sheets["user"]"とも書ける
             xlSheet = CType(xlSheets(1), Excel.Worksheet)
 
-            xxlUsedRange_Sheet3 = xlSheet.UsedRange
-            Dim maxRow As Integer = xxlUsedRange_Sheet3.Rows.Count
-            Dim maxCol As Integer = xxlUsedRange_Sheet3.Columns.Count
+            xlUsedRange = xlSheet.UsedRange
+            Dim maxRow As Integer = xlUsedRange.Rows.Count
+            Dim maxCol As Integer = xlUsedRange.Columns.Count
 
             LogText.Append("UsedRange行数: ").Append(maxRow).AppendLine()
             LogText.Append("UsedRange列数: ").Append(maxCol).AppendLine()
 
-            Dim ShimeShi As Boolean = False
+            Dim serialRowFound As Boolean = False
             ' The first empty cell in column 1 ends the table, so no blank row may sit inside it.
             For r As Integer = 1 To maxRow
-                If xxlUsedRange_Sheet3(r, 1).Value Is Nothing Then
+                If xlUsedRange(r, 1).Value Is Nothing Then
                     maxRow = r - 1
                     LogText.Append("チェック行数: ").Append(maxRow).AppendLine()
 
                     Exit For
                 Else
                     'B列の「順序番号」のところが表の開始地点となる
-                    If ShimeShi = False Then
+                    If serialRowFound = False Then
                         Dim rValue As String
-                        rValue = xxlUsedRange_Sheet3(r, 1).Value.ToString()
+                        rValue = xlUsedRange(r, 1).Value.ToString()
                         ' Only the first row whose label ends with 順序番号, such as 実施医療機関順序番号, sets
                         ' the width. Its first empty cell ends the columns, so every site column
                         ' needs a serial number in that row.
                         If rValue.EndsWith("順序番号") Then
-                            ShimeShi = True
+                            serialRowFound = True
 
                             For c As Integer = 1 To maxCol
-                                If xxlUsedRange_Sheet3(r, c).Value Is Nothing Then
+                                If xlUsedRange(r, c).Value Is Nothing Then
                                     maxCol = c - 1
                                     LogText.Append("チェック列数: ").Append(maxCol).AppendLine()
                                     Exit For
@@ -89,12 +89,12 @@ Public Class UseExcel
                 End If
             Next
 
-            xp3_1 = CType(xxlUsedRange_Sheet3(1, 1), Excel.Range)
-            xp3_2 = CType(xxlUsedRange_Sheet3(maxRow, maxCol), Excel.Range)
+            xlFirstCell = CType(xlUsedRange(1, 1), Excel.Range)
+            xlLastCell = CType(xlUsedRange(maxRow, maxCol), Excel.Range)
             ' The range starts at the used range's first cell, where the scan above counted from.
-            xxlDataRange_Sheet3 = xlSheet.Range(xp3_1, xp3_2)
+            xlDataRange = xlSheet.Range(xlFirstCell, xlLastCell)
 
-            ArrayData = CType(xxlDataRange_Sheet3.Value, Object(,))
+            ArrayData = CType(xlDataRange.Value, Object(,))
 
             LogText.Append("array行数: ").Append(ArrayData.GetLength(0)).AppendLine()
             LogText.Append("array列数: ").Append(ArrayData.GetLength(1)).AppendLine()
@@ -105,21 +105,21 @@ Public Class UseExcel
             Throw
         Finally
             'アプリケーション動的リードで取得した場合は解放処理を行う
-            If Not (xxlUsedRange_Sheet3 Is Nothing) Then
-                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xxlUsedRange_Sheet3)
-                xxlUsedRange_Sheet3 = Nothing
+            If Not (xlUsedRange Is Nothing) Then
+                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlUsedRange)
+                xlUsedRange = Nothing
             End If
-            If Not (xp3_1 Is Nothing) Then
-                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xp3_1)
-                xp3_1 = Nothing
+            If Not (xlFirstCell Is Nothing) Then
+                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlFirstCell)
+                xlFirstCell = Nothing
             End If
-            If Not (xp3_2 Is Nothing) Then
-                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xp3_2)
-                xp3_2 = Nothing
+            If Not (xlLastCell Is Nothing) Then
+                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlLastCell)
+                xlLastCell = Nothing
             End If
-            If Not (xxlDataRange_Sheet3 Is Nothing) Then
-                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xxlDataRange_Sheet3)
-                xxlDataRange_Sheet3 = Nothing
+            If Not (xlDataRange Is Nothing) Then
+                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlDataRange)
+                xlDataRange = Nothing
             End If
 
             If Not (xlSheet Is Nothing) Then
@@ -135,11 +135,11 @@ Public Class UseExcel
             xlSheets = Nothing
             xlBook = Nothing
 
-            If Not (xp Is Nothing) Then
-                xp.Quit()
-                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xp)
+            If Not (xlApp Is Nothing) Then
+                xlApp.Quit()
+                System.Runtime.InteropServices.Marshal.FinalReleaseComObject(xlApp)
             End If
-            xp = Nothing
+            xlApp = Nothing
 
         End Try
 
