@@ -36,10 +36,10 @@ Public Class Fm12_01_InfoCombinationItem
         common.setChangeInfoBtnColor(XML_DATA.SelectSingleNode(MY_XPATH), chgInfoButtonList, iRowIndex)
 
         ' 画面サイズをスクリーンサイズに合わせる
-        Dim screenWidth As Integer = Screen.PrimaryScreen.Bounds.Height
+        Dim screenHeight As Integer = Screen.PrimaryScreen.Bounds.Height
         ' The local variable holds the primary screen's height. For a 1080-pixel screen the form
         ' becomes 1020 high and the panel 940, leaving room for the top buttons.
-        Me.Height = screenWidth - 60
+        Me.Height = screenHeight - 60
         Me.Panel1.Height = Me.Height - 80
 
 
@@ -56,14 +56,14 @@ Public Class Fm12_01_InfoCombinationItem
             .Items.Add("医療機器")
             .Items.Add("体外診断用医薬品")
             .Items.Add("再生医療等製品")
-            Dim pp As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_製品の別(KEY_XPATH))(iRowIndex))
-            If pp = "医薬品" Then
+            Dim productKind As String = getXmlTextData(XML_DATA.SelectNodes(Tag_主たる被験薬以外の情報_製品の別(KEY_XPATH))(iRowIndex))
+            If productKind = "医薬品" Then
                 .SelectedIndex = 1
-            ElseIf pp = "医療機器" Then
+            ElseIf productKind = "医療機器" Then
                 .SelectedIndex = 2
-            ElseIf pp = "体外診断用医薬品" Then
+            ElseIf productKind = "体外診断用医薬品" Then
                 .SelectedIndex = 3
-            ElseIf pp = "再生医療等製品" Then
+            ElseIf productKind = "再生医療等製品" Then
                 .SelectedIndex = 4
             Else
                 ' Any stored value not in the list, including an empty one, selects the blank
