@@ -176,7 +176,7 @@ Public Class Fm06_01_InfoPersonFillNote
         If Me.ADD_FLG Then
 
             '新規追加
-            Dim treatAsParents As XmlElement = DirectCast(XML_DATA.SelectSingleNode(Me.MY_XPATH), XmlElement)
+            Dim parentElement As XmlElement = DirectCast(XML_DATA.SelectSingleNode(Me.MY_XPATH), XmlElement)
             With Me.xElement
                 ' Each text node is appended to the empty element loaded from the template. This
                 ' runs once per form, because the form closes right after saving.
@@ -199,7 +199,7 @@ Public Class Fm06_01_InfoPersonFillNote
                 ' VARIABLELABEL stays in the template; only the data elements are copied into
                 ' XML_DATA.
                 If loopNode.Name <> "VARIABLELABEL" Then
-                    treatAsParents.AppendChild(XML_DATA.ImportNode(loopNode, True))
+                    parentElement.AppendChild(XML_DATA.ImportNode(loopNode, True))
                 End If
             Next
         Else

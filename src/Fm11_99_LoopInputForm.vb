@@ -307,24 +307,24 @@ Public Class Fm11_99_LoopInputForm
 
         Dim iTagName As String = DirectCast(sender, Button).Tag
         Dim changeInfoNode As XmlElement
-        Dim ADD_XML_DOC As XmlDocument
+        Dim changeInfoDoc As XmlDocument
 
         If (ADD_FLG) Then
             ' In add mode change information goes into the template copy, because no entry exists
             ' in XML_DATA until save.
             changeInfoNode = CType(xElement.SelectSingleNode(MY_XPATH & "/" & iTagName), XmlElement)
-            ADD_XML_DOC = xDocument
+            changeInfoDoc = xDocument
         Else
             ' ROW_INDEX selects the nth occurrence of the element across XML_DATA, which is the
             ' same row index used when saving and deleting.
             changeInfoNode = CType(XML_DATA.SelectNodes(MY_XPATH & "/" & iTagName)(ROW_INDEX), XmlElement)
-            ADD_XML_DOC = XML_DATA
+            changeInfoDoc = XML_DATA
         End If
 
-        Dim addFm As New Fm92_ChangeInfo(changeInfoNode, ADD_XML_DOC)
+        Dim changeInfoForm As New Fm92_ChangeInfo(changeInfoNode, changeInfoDoc)
 
-        addFm.StartPosition = FormStartPosition.CenterScreen
-        If (addFm.ShowDialog = DialogResult.OK) Then
+        changeInfoForm.StartPosition = FormStartPosition.CenterScreen
+        If (changeInfoForm.ShowDialog = DialogResult.OK) Then
             chgBtnColor()
         End If
 
